@@ -1,0 +1,14 @@
+Option Strict Off
+Option Explicit On
+'------------------------------------------------------------------------
+#Region " Imports "
+
+Imports System.Data.Common
+#End Region
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Private Property EventHandler As clsEventHandler
+
+End Class
