@@ -449,9 +449,9 @@ Public Class clsSettings
             iSplitter_Main_Vertical = CInt(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "SplitMV", CStr(165)))
             iSplitter_Right_Horizontal = CInt(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "SplitRH", CStr(185)))
 
-            iLVColumnSize_0 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_0", CStr(0)))
-            iLVColumnSize_1 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_1", CStr(0)))
-            iLVColumnSize_2 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_2", CStr(0)))
+            iLVColumnSize_0 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_0", CStr(150)))
+            iLVColumnSize_1 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_1", CStr(150)))
+            iLVColumnSize_2 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_2", CStr(150)))
             iLVColumnSize_3 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_3", CStr(0)))
             iLVColumnSize_4 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_4", CStr(0)))
             iLVColumnSize_5 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_5", CStr(0)))

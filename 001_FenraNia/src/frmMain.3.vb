@@ -9,6 +9,4 @@ Imports System.Data.Common
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Property EventHandler As clsEventHandler
-
 End Class

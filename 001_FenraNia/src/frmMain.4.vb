@@ -65,7 +65,7 @@ Partial Public Class frmMain
 
         'Check License
         If Not o_Settings.CheckLicense() Then
-            MessageBox.Show(GetLangText(LICENSE_EXPIRED, o_Settings.CultureInfo), 0, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(GetLangText(LICENSE_EXPIRED, o_Settings.CultureInfo), GetLangText(LICENSE_EXPIRED_HEADER, o_Settings.CultureInfo), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Me.Close()
         End If
 

@@ -539,13 +539,6 @@ NextCase:
         oAboutFrm.ShowDialog(Me)
     End Sub
 
-    Private Sub MenuItem31_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim oFrm As New frmRegisterProduct()
-
-        oFrm.ShowDialog(Me)
-
-    End Sub
-
     Private Sub lv_RecipeData_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lv_RecipeData.Click
         Dim sTag() As String
         Dim oField As clsField

@@ -1,0 +1,86 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The main window as Sub Main creates it. Its Load runs the program's licence check, which the
+''' licence stand-in refuses; the harness closes that message and cancels the close that follows,
+''' so that a test goes on behind the check.
+''' </summary>
+Public Class MainHarness
+    Inherits frmMain
+
+    Private bLicenceRefused As Boolean = False
+
+    Protected Overrides Sub OnClosing(ByVal e As System.ComponentModel.CancelEventArgs)
+        If Not bLicenceRefused Then
+            bLicenceRefused = True
+            e.Cancel = True
+            Return
+        End If
+        MyBase.OnClosing(e)
+    End Sub
+
+    Public Function Invoke(ByVal sMethod As String, ParamArray args() As Object) As Object
+        Return GetType(frmMain).InvokeMember(sMethod, BindingFlags.InvokeMethod Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance, Nothing, Me, args)
+    End Function
+
+    Public Function Field(ByVal sName As String) As Object
+        Return GetType(frmMain).GetField(sName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Me)
+    End Function
+End Class
+
+''' <summary>
+''' Answers every message box the program shows while a test runs, and keeps its text.
+''' </summary>
+Public Class MessageCloser
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    Public Answer As DialogResult = DialogResult.OK
+    Private WithEvents oTimer As New Timer With {.Interval = 50}
+
+    Public Sub New()
+        oTimer.Start()
+    End Sub
+
+    Private Sub oTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles oTimer.Tick
+        For Each oForm As Form In Application.OpenForms
+            If oForm.GetType().Name = "MessageBoxForm" AndAlso oForm.Visible Then
+                Messages.Add(CStr(oForm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(oForm)))
+                oForm.DialogResult = Answer
+                Exit For
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        oTimer.Dispose()
+    End Sub
+End Class
+
+Public Module UiHelper
+
+    ''' <summary>
+    ''' Creates the main window as Sub Main does and shows it.
+    ''' </summary>
+    Public Function StartMain(ByVal oCloser As MessageCloser, Optional ByVal sInitFile As String = "") As MainHarness
+        Dim oMain As New MainHarness
+        oMain.InitRecipeFile = sInitFile
+        oMain.Show()
+        Application.DoEvents()
+        Return oMain
+    End Function
+
+    ''' <summary>
+    ''' Runs the message loop for a while, so that timers and message boxes are served.
+    ''' </summary>
+    Public Sub Pump(Optional ByVal iMilliseconds As Integer = 200)
+        Dim dEnd As Date = Now.AddMilliseconds(iMilliseconds)
+        Do While Now < dEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+End Module
