@@ -19,6 +19,12 @@ Public Class frmPrint
     Private iNextLine As Integer = 1
     Private oFont As New Font("Arial", 10)
 
+    Public Sub New()
+        MyBase.New()
+        Me.ClientSize = New Size(900, 900)
+        Me.PrintPreviewControl.Zoom = 1.0
+    End Sub
+
     Public Property ProjectFilename() As String
         Get
             Return sProjectFilename

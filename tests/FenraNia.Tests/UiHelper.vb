@@ -28,6 +28,10 @@ Public Class MainHarness
     Public Function Field(ByVal sName As String) As Object
         Return GetType(frmMain).GetField(sName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Me)
     End Function
+
+    Public Function SelectedText() As String
+        Return tree_Recipes.SelectedNode.Text
+    End Function
 End Class
 
 ''' <summary>
@@ -71,6 +75,42 @@ Public Module UiHelper
         Application.DoEvents()
         Return oMain
     End Function
+
+    ''' <summary>
+    ''' A copy of the sample project (three recipes) in a folder of its own.
+    ''' </summary>
+    Public Function SampleProject() As String
+        Dim sDir As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(sDir)
+        Dim sFile As String = IO.Path.Combine(sDir, "sample.rfl")
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "sample.rfl"), sFile)
+        Return sFile
+    End Function
+
+    ''' <summary>
+    ''' Runs oOpen, which shows a modal dialog; once the dialog is up, hands it to oInDialog and
+    ''' closes it, unless oInDialog closed it already.
+    ''' </summary>
+    Public Sub WithModal(ByVal oOpen As Action, ByVal oInDialog As Action(Of Form))
+        Dim oTimer As New Timer With {.Interval = 100}
+        Dim oOpenForms As New List(Of Form)
+        For Each oForm As Form In Application.OpenForms
+            oOpenForms.Add(oForm)
+        Next
+        AddHandler oTimer.Tick, Sub()
+                                    For Each oForm As Form In Application.OpenForms
+                                        If Not oOpenForms.Contains(oForm) AndAlso oForm.Modal AndAlso oForm.GetType().Name <> "MessageBoxForm" Then
+                                            oTimer.Stop()
+                                            oInDialog(oForm)
+                                            If oForm.Visible Then oForm.Close()
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        oTimer.Start()
+        oOpen()
+        oTimer.Dispose()
+    End Sub
 
     ''' <summary>
     ''' Runs the message loop for a while, so that timers and message boxes are served.
