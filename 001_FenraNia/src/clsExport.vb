@@ -105,11 +105,11 @@ Public Class clsExport
     ''' </summary>
     Private Shared Function IsInsideFolder(ByVal sBasePath As String, ByVal sPath As String) As Boolean
         Try
-            Dim sBase As String = Path.GetFullPath(sBasePath)
+            Dim sBase As String = Path.GetFullPath(sBasePath.Replace("\"c, Path.DirectorySeparatorChar))
             If Not sBase.EndsWith(Path.DirectorySeparatorChar.ToString()) Then
                 sBase &= Path.DirectorySeparatorChar.ToString()
             End If
-            Dim sFull As String = Path.GetFullPath(sPath)
+            Dim sFull As String = Path.GetFullPath(sPath.Replace("\"c, Path.DirectorySeparatorChar))
             Return sFull.StartsWith(sBase, StringComparison.OrdinalIgnoreCase)
         Catch ex As Exception
             Return False
@@ -276,16 +276,16 @@ Public Class clsExport
         sglbDestPath = sDestPath
 
         If File.Exists(oSrcRecipeColl.Filename) Then
-            Dim sDestFile() As String = Split(oSrcRecipeColl.Filename, "\")
+            Dim sDestFile() As String = Split(oSrcRecipeColl.Filename, Path.DirectorySeparatorChar)
             Dim sDestFname As String
-            ' The recipe filename must contain a backslash; a bare name is reported as not found.
+            ' The recipe filename must contain a folder; a bare name is reported as not found.
             If UBound(sDestFile) > 0 Then
                 sDestFname = sDestFile(UBound(sDestFile))
                 ' Creates the staging folder and its gfx subfolder in one call.
                 Directory.CreateDirectory(sDestPath & "gfx")
                 oRCol = oSrcRecipeColl.RecipesCollection
 
-                For Each oObj In oRCol
+                For Each oObj In New ArrayList(oRCol)
                     If TypeOf (oObj) Is clsRecipe Then
                         Dim oCurrFileRec As clsRecipe = CType(oObj, clsRecipe)
 
@@ -298,7 +298,7 @@ Public Class clsExport
                             RaiseEvent ArrangeInfo(oInfo.Name)
 
                             sSrcPic = oInfo.PictureFile
-                            sDestFile = Split(sSrcPic, "\")
+                            sDestFile = Split(sSrcPic, Path.DirectorySeparatorChar)
                             ' Pictures without a backslash in their path, or whose file is
                             ' missing, keep their original path.
                             If UBound(sDestFile) > 0 Then
@@ -324,7 +324,7 @@ Public Class clsExport
                         ' adjust the filename for the patterns
                         colFields = oCurrFileRec.GetAllFields
 
-                        For Each oField In colFields
+                        For Each oField In New ArrayList(colFields)
                             RaiseEvent ArrangeField(oField.ID)
 
                             colInfos = oField.GetAllInfos
@@ -332,7 +332,7 @@ Public Class clsExport
                                 RaiseEvent ArrangeInfo(oInfo.Name)
 
                                 sSrcPic = oInfo.PictureFile
-                                sDestFile = Split(sSrcPic, "\")
+                                sDestFile = Split(sSrcPic, Path.DirectorySeparatorChar)
                                 If UBound(sDestFile) > 0 AndAlso File.Exists(sSrcPic) Then
 
                                     RaiseEvent CopyFile(sSrcPic, sDestPath & "gfx\" & sDestFile(UBound(sDestFile)))

@@ -113,6 +113,26 @@ Public Module UiHelper
     End Sub
 
     ''' <summary>
+    ''' Runs oOpen, which shows the file dialog oDialog, and answers it with sFile.
+    ''' </summary>
+    Public Sub WithFileDialog(ByVal oDialog As FileDialog, ByVal sFile As String, ByVal oOpen As Action)
+        Dim oTimer As New Timer With {.Interval = 100}
+        Dim oFlags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim iTries As Integer = 0
+        AddHandler oTimer.Tick, Sub()
+                                    Dim oForm As Form = CType(GetType(FileDialog).GetField("form", oFlags).GetValue(oDialog), Form)
+                                    If oForm Is Nothing OrElse Not oForm.Visible Then Return
+                                    ' The first answer may only change into the file's folder.
+                                    iTries += 1
+                                    CType(GetType(FileDialog).GetField("fileNameComboBox", oFlags).GetValue(oDialog), ComboBox).Text = If(iTries = 1, sFile, IO.Path.GetFileName(sFile))
+                                    CType(GetType(FileDialog).GetField("openSaveButton", oFlags).GetValue(oDialog), Button).PerformClick()
+                                End Sub
+        oTimer.Start()
+        oOpen()
+        oTimer.Dispose()
+    End Sub
+
+    ''' <summary>
     ''' Runs the message loop for a while, so that timers and message boxes are served.
     ''' </summary>
     Public Sub Pump(Optional ByVal iMilliseconds As Integer = 200)
