@@ -202,7 +202,7 @@ Partial Public Class frmMain
     End Function
 
     Public Function Connect() As Boolean
-
+        Return OptionsForm.Connect()
     End Function
 
     Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing

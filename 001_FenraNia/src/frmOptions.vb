@@ -3,6 +3,7 @@ Partial Public Class frmOptions
     Public Event ServerStateChanged()
 
     Private b_ServerCreated As Boolean = False
+    Private o_OPCServer As Object = Nothing
     Private frm_lclMainInstance As frmMain = Nothing
     Private o_Settings As clsSettings = Nothing
     Private WithEvents EventHandler As clsEventHandler = Nothing
@@ -16,6 +17,7 @@ Partial Public Class frmOptions
 
     Public ReadOnly Property OPCServer()
         Get
+            Return o_OPCServer
         End Get
     End Property
 
@@ -50,7 +52,15 @@ Partial Public Class frmOptions
     End Sub
 
     Public Function Connect()
-
+        Try
+            o_OPCServer = CreateObject(o_Settings.OPCServer)
+            b_ServerCreated = True
+        Catch
+            o_OPCServer = Nothing
+            b_ServerCreated = False
+        End Try
+        RaiseEvent ServerStateChanged()
+        Return b_ServerCreated
     End Function
 
     Private Sub GetSettings()

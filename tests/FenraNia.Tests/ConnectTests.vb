@@ -1,0 +1,37 @@
+Public Class ConnectTests
+
+    Private Sub ClickConnect(ByVal oMain As MainHarness)
+        oMain.Invoke("ToolBar1_ButtonClick", oMain.ToolBar1, New ToolBarButtonClickEventArgs(oMain.tbbtn_Connect))
+    End Sub
+
+    <Fact>
+    Public Sub ConnectCreatesTheNamedServerAndAnUnknownNameDisconnects()
+        Dim sSaved As String = GetSetting("RenreLor Recipe Manager", "GlobalSettings", "OPCServer", "S7200.OPCServer")
+        Try
+            SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "OPCServer", "S7200.OPCServer")
+            Using oCloser As New MessageCloser
+                Dim oMain As MainHarness = StartMain(oCloser, SampleProject())
+                Dim oOptions As frmOptions = CType(oMain.Field("_OptionsForm"), frmOptions)
+                ClickConnect(oMain)
+                Assert.True(oOptions.ServerCreated)
+                Assert.IsType(Of S7200OPCServer)(oOptions.OPCServer)
+                Assert.Equal("Online", oMain.tree_Recipes.Nodes(1).Text)
+
+                WithModal(Sub() oMain.mnuMain_ShowSettings.PerformClick(),
+                          Sub(oDialog)
+                              CType(oDialog, frmOptions).txt_OPCServer.Text = "Nobody.Server"
+                              CType(oDialog, frmOptions).btn_OK.PerformClick()
+                          End Sub)
+                ClickConnect(oMain)
+                Assert.False(oOptions.ServerCreated)
+                Assert.Equal(0, oMain.tree_Recipes.Nodes.Count)
+                Assert.Equal(0, oMain.lv_RecipeData.Items.Count)
+                Assert.Equal("disconected", oMain.StatusBar.Text)
+                oMain.Dispose()
+            End Using
+        Finally
+            SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "OPCServer", sSaved)
+        End Try
+    End Sub
+
+End Class
