@@ -235,7 +235,79 @@ Public Class frmDeleteMultipleRecipes
                         ' Enable Back Button to enable again closing
                         btnCancel.Enabled = True
                     Case e_DeleteMethod.FieldDependent
+                        ' Each listed row is a pair {field name, value} that a recipe must hold
+                        Dim coFieldValues As New Collection
+                        For Each oItem As ListViewItem In lv_FieldSearch.Items
+                            coFieldValues.Add(New String() {oItem.Text, oItem.SubItems(1).Text})
+                        Next
+                        ' reset ProgressBar
+                        prgBarRecipeDelete.Value = 0
+                        prgBarRecipeDelete.Minimum = 0
+                        prgBarRecipeDelete.Maximum = oMainInstance.GetRecipesWithFieldValuesCount(coFieldValues)
+                        ' Check if any recipe holds the field values
+                        If prgBarRecipeDelete.Maximum = 0 Then
+                            Select Case oSettings.CultureInfo
+                                Case "de"
+                                    MessageBox.Show("Kein Rezept des Projekts enthält diese Feldwerte.", "Nicht möglich", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                                Case "en"
+                                    MessageBox.Show("No recipe in the project holds these field values.", "Not possible", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            End Select
+                            Exit Sub
+                        End If
+                        ' Check if all recipes would be deleted
+                        If prgBarRecipeDelete.Maximum >= iRecipeCount Then
+                            ' Not all recipes should be deleted --> abort and tell user
+                            Select Case oSettings.CultureInfo
+                                Case "de"
+                                    MessageBox.Show("Ihre Feldwerte würden alle Rezepte des Projekts löschen." & vbNewLine & "Dies ist nicht möglich da mindestens ein Rezept im Projekt verbleiben muss.", "Nicht möglich", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                                Case "en"
+                                    MessageBox.Show("Your field values would delete all recipes in the project." & vbNewLine & "This is not possible because at least one recipe have to remain in the project.", "Not possible", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            End Select
+                            Exit Sub
+                        End If
 
+                        ' go to Page 2 of Wizard
+                        Panel2.Visible = True
+                        Panel1.Visible = False
+                        iWizardStep = CShort(iWizardStep + 1)
+
+                        ' Disable Forward button
+                        btnForward.Visible = False
+                        ' remove width of forward button from Back button
+                        btnCancel.Left = btnForward.Left
+                        ' Disable Back Button to prevent closing the form during storage
+                        btnCancel.Enabled = False
+                        ' Give User Information through which section the Form is running
+                        Select Case oSettings.CultureInfo
+                            Case "de"
+                                ' Change text of Button "Close"
+                                btnCancel.Text = "Schließen"
+                                txtProgress.AppendText("Löschen, Feldwerte:" + vbNewLine)
+                            Case "en"
+                                btnCancel.Text = "Close"
+                                txtProgress.AppendText("Deleting, Field values:" + vbNewLine)
+                        End Select
+                        For Each sFieldValue As String() In coFieldValues
+                            txtProgress.AppendText(sFieldValue(0) + " = " + sFieldValue(1) + vbNewLine)
+                        Next
+                        txtProgress.AppendText("*****************************************" + vbNewLine)
+                        ' Scroll down to actual position
+                        txtProgress.SelectionStart = txtProgress.TextLength - 1
+                        txtProgress.ScrollToCaret()
+
+                        ' Delete the Recipes holding the field values
+                        oMainInstance.DeleteMultipleRecipesWithFieldValues(coFieldValues)
+                        Select Case oSettings.CultureInfo
+                            Case "de"
+                                txtProgress.AppendText("Fertig !")
+                            Case "en"
+                                txtProgress.AppendText("Done !")
+                        End Select
+                        ' Scroll down to actual position
+                        txtProgress.SelectionStart = txtProgress.TextLength - 1
+                        txtProgress.ScrollToCaret()
+                        ' Enable Back Button to enable again closing
+                        btnCancel.Enabled = True
                     Case e_DeleteMethod.SearchPattern
                         Select Case True
                             ' The regular-expression option is validated first. The wildcard
@@ -264,7 +336,7 @@ Public Class frmDeleteMultipleRecipes
                                 ' and as the value the following check tests.
                                 prgBarRecipeDelete.Maximum = oMainInstance.GetRecipesWithSearchPatternCount(CStr(txt_SearchPattern.Text), frmMain.e_SearchMethod.RegularExpression, chkSearchPattern_CaseSensitive.Checked)
                                 ' Check if all recipes would be deleted
-                                If prgBarRecipeDelete.Maximum <= 1 Then
+                                If prgBarRecipeDelete.Maximum >= iRecipeCount Then
                                     ' Not all recipes should be deleted --> abort and tell user
                                     Select Case oSettings.CultureInfo
                                         Case "de"
@@ -326,7 +398,7 @@ Public Class frmDeleteMultipleRecipes
                                 ' beforehand.
                                 prgBarRecipeDelete.Maximum = oMainInstance.GetRecipesWithSearchPatternCount(CStr(txt_SearchPattern.Text), frmMain.e_SearchMethod.WildcardPattern, chkSearchPattern_CaseSensitive.Checked)
                                 ' Check if all recipes would be deleted
-                                If prgBarRecipeDelete.Maximum <= 1 Then
+                                If prgBarRecipeDelete.Maximum >= iRecipeCount Then
                                     ' Not all recipes should be deleted --> abort and tell user
                                     Select Case oSettings.CultureInfo
                                         Case "de"
@@ -413,6 +485,31 @@ Public Class frmDeleteMultipleRecipes
 #End Region
 
 #Region "Event Handlers"
+    ''' <summary>
+    ''' Adds the field name and value as a row of the field value list.
+    ''' </summary>
+    Private Sub btn_AddField_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_AddField.Click
+        Dim oItem As New ListViewItem(txt_Fieldname.Text)
+        oItem.SubItems.Add(txt_FieldValue.Text)
+        lv_FieldSearch.Items.Add(oItem)
+    End Sub
+
+    ''' <summary>
+    ''' Puts the field name and value into the selected row.
+    ''' </summary>
+    Private Sub btn_ModifyField_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ModifyField.Click
+        If lv_FieldSearch.SelectedItems.Count > 0 Then
+            lv_FieldSearch.SelectedItems(0).Text = txt_Fieldname.Text
+            lv_FieldSearch.SelectedItems(0).SubItems(1).Text = txt_FieldValue.Text
+        End If
+    End Sub
+
+    Private Sub btn_DeleteField_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_DeleteField.Click
+        If lv_FieldSearch.SelectedItems.Count > 0 Then
+            lv_FieldSearch.SelectedItems(0).Remove()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Progress for the search-pattern deletions comes only from this handler, which runs once per
     ''' RecipeXYDeleted event and adds one step to the bar. The Try keeps an extra event from

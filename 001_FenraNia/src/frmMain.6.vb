@@ -328,16 +328,24 @@ Partial Public Class frmMain
     End Function
 
     Public Sub DeleteMultipleRecipesWithSearchPattern(ByVal sSearchPattern As String, ByVal eSearchMode As e_SearchMethod, Optional ByVal bCaseSensitive As Boolean = True)
-        ' This local hides the field of the same name, so searches stored under handles are not
+        DeleteSearchResults(SearchRecipesWithSearchPattern(sSearchPattern, eSearchMode, bCaseSensitive))
+    End Sub
+
+    Public Sub DeleteMultipleRecipesWithFieldValues(ByVal coFieldValues As Collection)
+        DeleteSearchResults(SearchRecipesWithFieldValues(coFieldValues))
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the recipes of search results whose entries have the form "index|tag".
+    ''' </summary>
+    Private Sub DeleteSearchResults(ByVal coSearchResults As Collection)
+        ' This parameter hides the field of the same name, so searches stored under handles are not
         ' touched.
-        Dim coSearchResults As Collection
         Dim sSplit() As String, sSecondSplit() As String
         Dim oNode As TreeNode
         Dim sItem As String = ""
         Dim s_RecNum As String = "", s_RecTag As String = "", s_RecipeNum As String = ""
         Dim s_RecipeName As String = "", s_RecipeNumber As String = ""
-
-        coSearchResults = SearchRecipesWithSearchPattern(sSearchPattern, eSearchMode, bCaseSensitive)
 
         For Each sItem In coSearchResults
             sSplit = Split(sItem, "|")
@@ -390,6 +398,47 @@ Partial Public Class frmMain
         coSearchResults = SearchRecipesWithSearchPattern(sSearchPattern, eSearchMode, bCaseSensitive)
 
         GetRecipesWithSearchPatternCount = coSearchResults.Count
+    End Function
+
+    Public Function GetRecipesWithFieldValuesCount(ByVal coFieldValues As Collection) As Integer
+        GetRecipesWithFieldValuesCount = SearchRecipesWithFieldValues(coFieldValues).Count
+    End Function
+
+    ''' <summary>
+    ''' Each entry of coFieldValues is a pair {field name, value}. A recipe matches when, for every
+    ''' pair, one of its fields has that name in the node's culture and holds that value.
+    ''' </summary>
+    Private Function SearchRecipesWithFieldValues(ByVal coFieldValues As Collection) As Collection
+        Dim oRootNode As System.Windows.Forms.TreeNode
+        Dim oResults As New Collection()
+
+        oRootNode = GetRootNode("Local")
+        If oRootNode Is Nothing = False Then
+            For Each oNode As TreeNode In oRootNode.Nodes
+                Dim sSplit() As String = Split(oNode.Tag, "|")
+                Dim oRecipe As clsRecipe = o_RecipeCollection.GetRecipe(sSplit(0))
+                Dim bMatch As Boolean = True
+
+                For Each sFieldValue As String() In coFieldValues
+                    Dim bFound As Boolean = False
+                    For Each oField As clsField In oRecipe.GetAllFields
+                        Dim oInfo As clsRecPatInfo = oField.GetInfoClass(sSplit(1))
+                        If oInfo IsNot Nothing AndAlso oInfo.Name = sFieldValue(0) AndAlso oField.Data = sFieldValue(1) Then
+                            bFound = True
+                        End If
+                    Next
+                    bMatch = bMatch And bFound
+                Next
+
+                If bMatch = True Then
+                    ' Same entries as the search-pattern search: "index|tag".
+                    Dim sNode As String = CStr(oNode.Index) & "|" & oNode.Tag
+                    oResults.Add(sNode, sNode)
+                End If
+            Next
+        End If
+
+        SearchRecipesWithFieldValues = oResults
     End Function
 
     Private Function SearchRecipesWithSearchPattern(ByVal sSearchPattern As String, ByVal eSearchMode As e_SearchMethod, Optional ByVal bCaseSensitive As Boolean = True) As Collection

@@ -1,0 +1,64 @@
+Public Class DeleteMultipleTests
+
+    ''' <summary>
+    ''' Opens the delete-multiple dialog from the recipe toolbar, lets oInDialog fill it and press
+    ''' Forward, and returns the recipes left in the tree.
+    ''' </summary>
+    Private Function DeleteMultiple(ByVal oMain As MainHarness, ByVal oInDialog As Action(Of frmDeleteMultipleRecipes)) As String
+        WithModal(Sub() oMain.Invoke("ToolBar_Recipes_ButtonClick", oMain.ToolBar_Recipes, New ToolBarButtonClickEventArgs(oMain.tbbtn_DeleteMultipleRecipes)),
+                  Sub(oDialog)
+                      oInDialog(CType(oDialog, frmDeleteMultipleRecipes))
+                      CType(oDialog, frmDeleteMultipleRecipes).btnForward.PerformClick()
+                      Pump()
+                  End Sub)
+        Return String.Join(", ", oMain.tree_Recipes.Nodes(0).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
+    End Function
+
+    <Fact>
+    Public Sub FieldValuesHeldByTwoRecipesDeleteExactlyThoseAndUnheldOnesDeleteNone()
+        Using oCloser As New MessageCloser
+            Dim oMain As MainHarness = StartMain(oCloser, SampleProject())
+            Dim AddRow = Sub(oDialog As frmDeleteMultipleRecipes, sName As String, sValue As String)
+                             oDialog.txt_Fieldname.Text = sName
+                             oDialog.txt_FieldValue.Text = sValue
+                             oDialog.btn_AddField.PerformClick()
+                         End Sub
+            Assert.Equal("Mixer (1), Mill (2), Mixer fast (3)", DeleteMultiple(oMain, Sub(d)
+                                                                                      d.rdo_DeleteFieldValue.Checked = True
+                                                                                      AddRow(d, "Temperature", "20")
+                                                                                      AddRow(d, "Speed", "999")
+                                                                                  End Sub))
+            Assert.Contains("No recipe in the project holds these field values.", oCloser.Messages)
+            Assert.Equal("Mixer fast (3)", DeleteMultiple(oMain, Sub(d)
+                                                                     d.rdo_DeleteFieldValue.Checked = True
+                                                                     AddRow(d, "Speed", "999")
+                                                                     AddRow(d, "Temperature", "20")
+                                                                     d.lv_FieldSearch.Items(0).Selected = True
+                                                                     d.txt_Fieldname.Text = "Temperature"
+                                                                     d.btn_ModifyField.PerformClick()
+                                                                     d.lv_FieldSearch.Items(1).Selected = True
+                                                                     d.btn_DeleteField.PerformClick()
+                                                                 End Sub))
+            oMain.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SearchPatternDeletesItsHitsButNeverTheLastRecipe()
+        Using oCloser As New MessageCloser
+            Dim oMain As MainHarness = StartMain(oCloser, SampleProject())
+            Assert.Equal("Mixer (1), Mill (2), Mixer fast (3)", DeleteMultiple(oMain, Sub(d)
+                                                                                      d.rdo_DeleteSearchPattern.Checked = True
+                                                                                      d.txt_SearchPattern.Text = "*"
+                                                                                  End Sub))
+            Assert.Contains(oCloser.Messages, Function(s) s.StartsWith("Your search pattern would delete all recipes"))
+            Assert.Equal("Mixer (1), Mixer fast (3)", DeleteMultiple(oMain, Sub(d)
+                                                                            d.rdo_DeleteSearchPattern.Checked = True
+                                                                            d.rdo_SearchPattern_RegularExpression.Checked = True
+                                                                            d.txt_SearchPattern.Text = "^Mi.l$"
+                                                                        End Sub))
+            oMain.Dispose()
+        End Using
+    End Sub
+
+End Class
