@@ -442,8 +442,8 @@ Public Class clsSettings
             s = Split(sExecutableName, "\")
             sExecutableName = CStr(s(UBound(s)))
             sAppEXE = GetSetting("RenreLor Recipe Manager", "GlobalSettings", "AppEXE", sExecutableName)
-            sRestartDir = GetSetting("RenreLor Recipe Manager", "GlobalSettings", "RestartDir", "")
-            sRestartEXE = GetSetting("RenreLor Recipe Manager", "GlobalSettings", "RestartEXE", "")
+            sRestartDir = GetSetting("RenreLor Recipe Manager", "GlobalSettings", "RestartDir", Application.StartupPath)
+            sRestartEXE = GetSetting("RenreLor Recipe Manager", "GlobalSettings", "RestartEXE", IO.Path.Combine(Application.StartupPath, "MelvaRio.exe"))
 
 
             iSplitter_Main_Vertical = CInt(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "SplitMV", CStr(165)))

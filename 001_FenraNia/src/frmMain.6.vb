@@ -694,6 +694,9 @@ NextCase:
             oNewProcess.StartInfo.Arguments = "/ID:" & sDebugInfo
             oNewProcess.Start()
 
+            ' The options dialog is still open and has disabled this form, and Mono ignores Close
+            ' on a disabled form.
+            Me.Enabled = True
             Me.Close()
         End If
     End Sub
