@@ -518,6 +518,8 @@ Partial Public Class frmMain
         ofd_RecipesFile.InitialDirectory = o_Settings.RecipeFileDirectory
         If ofd_RecipesFile.ShowDialog = Windows.Forms.DialogResult.OK Then
             LoadRecipesFile(ofd_RecipesFile.FileName)
+            'set actual project filename
+            o_Settings.ActualProjectFilename = ofd_RecipesFile.FileName
             Dim sSplit() As String = Split(ofd_RecipesFile.FileName, "\")
             ' Only the part after the last "\" is shown, so "dir\a.rcp" gives "a.rcp".
             Me.Text = "RenreLor Recipe Manager - " & sSplit(UBound(sSplit))
