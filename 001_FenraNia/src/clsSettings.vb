@@ -507,6 +507,7 @@ Public Class clsSettings
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "ExpertModeAuthorization", CStr(sExpertModeAuthorization))
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "MostRecentProject", sMostRecentProject)
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "ShowRecipeNumberInBrackets", CStr(bShowRecipeNumberInBrackets))
+            SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "OpenMostRecentProjectAtStartup", CStr(bOpenMostRecentProjectAtStartup))
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "InstallDir", sInstallDir)
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "AppEXE", CStr(sAppEXE))
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "RestartDir", sRestartDir)

@@ -44,6 +44,23 @@ Public Class DeleteMultipleTests
     End Sub
 
     <Fact>
+    Public Sub ARangeOfNumbersIsDeletedButNeverAllRecipes()
+        Using oCloser As New MessageCloser
+            Dim oMain As MainHarness = StartMain(oCloser, SampleProject())
+            oCloser.Answer = DialogResult.Yes
+            Assert.Equal("Mixer (1), Mill (2), Mixer fast (3)", DeleteMultiple(oMain, Sub(d)
+                                                                                      d.num_DeleteConsecutivelyTo.Value = 3
+                                                                                  End Sub))
+            Assert.Contains(GetLangText(modLangSpecificMassages.e_TextIdentifier.TOO_MANY_RECIPES_TO_DELETE, "en"), oCloser.Messages)
+            Assert.Equal("Mixer (1)", DeleteMultiple(oMain, Sub(d)
+                                                                d.num_DeleteConsecutivelyTo.Value = 3
+                                                                d.num_DeleteConsecutivelyFrom.Value = 2
+                                                            End Sub))
+            oMain.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SearchPatternDeletesItsHitsButNeverTheLastRecipe()
         Using oCloser As New MessageCloser
             Dim oMain As MainHarness = StartMain(oCloser, SampleProject())
