@@ -63,7 +63,7 @@ Public Class NewProjectTests
                 Dim oMain As MainHarness = StartMain(oCloser)
                 oMain.mnuMain_NewProject.PerformClick()
                 Assert.Contains(GetLangText(modLangSpecificMassages.e_TextIdentifier.PATTERN_DIRECTORY_DOES_NOT_EXIST, "en"), oCloser.Messages)
-                Assert.Equal(0, oMain.tree_Recipes.Nodes.Count)
+                Assert.Empty(Application.OpenForms.OfType(Of frmNewRecipesFile)())
                 oMain.Dispose()
             End Using
         Finally
