@@ -1,6 +1,16 @@
 Public Class StartTests
 
     <Fact>
+    Public Sub TheSplashScreenShowsTheVersionAndClosesByItself()
+        Dim oSplash As New frmSplash
+        Dim dStart As Date = Now
+        oSplash.ShowDialog()
+        Assert.True(Now - dStart < TimeSpan.FromSeconds(10))
+        Assert.Equal("Version: " & GetType(frmMain).Assembly.GetName().Version.ToString(), oSplash.lblRecipeManager_Version.Text)
+        oSplash.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub MainWindowIsBuiltFromItsResourcesAndTheLicenceIsRefused()
         Using oCloser As New MessageCloser
             Dim oMain As MainHarness = StartMain(oCloser)
