@@ -11,7 +11,7 @@ Public Class DeleteMultipleTests
                       CType(oDialog, frmDeleteMultipleRecipes).btnForward.PerformClick()
                       Pump()
                   End Sub)
-        Return String.Join(", ", oMain.tree_Recipes.Nodes(0).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
+        Return oMain.RecipeNames()
     End Function
 
     <Fact>

@@ -1,14 +1,10 @@
 Public Class ProjectTests
 
-    Private Function RecipeNames(ByVal oMain As MainHarness) As String
-        Return String.Join(", ", oMain.tree_Recipes.Nodes(0).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
-    End Function
-
     <Fact>
     Public Sub AProjectGivenAtStartIsLoaded()
         Using oCloser As New MessageCloser
             Dim oMain As MainHarness = StartMain(oCloser, SampleProject())
-            Assert.Equal("Mixer (1), Mill (2), Mixer fast (3)", RecipeNames(oMain))
+            Assert.Equal("Mixer (1), Mill (2), Mixer fast (3)", oMain.RecipeNames())
             Assert.EndsWith("sample.rfl", oMain.Text)
             Assert.True(oMain.mnuMain_SaveProject.Enabled)
             oMain.Dispose()

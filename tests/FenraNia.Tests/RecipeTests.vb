@@ -1,9 +1,5 @@
 Public Class RecipeTests
 
-    Private Function RecipeNames(ByVal oMain As MainHarness) As String
-        Return String.Join(", ", oMain.tree_Recipes.Nodes(0).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
-    End Function
-
     ''' <summary>
     ''' Selects the recipe at iRecipe and its field at iField, as a click in the tree and the list does.
     ''' </summary>
@@ -74,7 +70,7 @@ Public Class RecipeTests
             EditLabel(oMain, "mnuTreeContext_ChangeRecipeName", "")
             Assert.Contains(oCloser.Messages, Function(s) s.StartsWith("You have to enter a name"))
             EditLabel(oMain, "mnuTreeContext_ChangeRecipeName", "Saw")
-            Assert.Equal("Mixer (1), Saw (2), Mixer fast (3)", RecipeNames(oMain))
+            Assert.Equal("Mixer (1), Saw (2), Mixer fast (3)", oMain.RecipeNames())
 
             oMain.tree_Recipes.SelectedNode = oMain.tree_Recipes.Nodes(0).Nodes(1)
             EditLabel(oMain, "mnuTreeContext_ChangeRecipeNumber", "3")
@@ -82,7 +78,7 @@ Public Class RecipeTests
             Assert.Contains(GetLangText(modLangSpecificMassages.e_TextIdentifier.RECIPENUMBER_ALREADY_ASSIGNED, "en"), oCloser.Messages)
             oMain.tree_Recipes.SelectedNode = oMain.tree_Recipes.Nodes(0).Nodes(1)
             EditLabel(oMain, "mnuTreeContext_ChangeRecipeNumber", "7")
-            Assert.Equal("Mixer (1), Mixer fast (3), Saw (7)", RecipeNames(oMain))
+            Assert.Equal("Mixer (1), Mixer fast (3), Saw (7)", oMain.RecipeNames())
             oMain.Dispose()
         End Using
     End Sub
@@ -92,7 +88,7 @@ Public Class RecipeTests
         Using oCloser As New MessageCloser
             Dim oMain As MainHarness = StartMain(oCloser, SampleProject())
             oMain.Invoke("ToolBar_Recipes_ButtonClick", oMain.ToolBar_Recipes, New ToolBarButtonClickEventArgs(oMain.tbbtn_OneNewRecipe))
-            Assert.Contains("Mixer fast (3), NEW_RECIPE (4)", RecipeNames(oMain))
+            Assert.Contains("Mixer fast (3), NEW_RECIPE (4)", oMain.RecipeNames())
             WithModal(Sub() oMain.Invoke("ToolBar_Recipes_ButtonClick", oMain.ToolBar_Recipes, New ToolBarButtonClickEventArgs(oMain.tbbtn_MultipleNewRecipes)),
                       Sub(oDialog)
                           Dim oForm As frmMultipleNewRecipes = CType(oDialog, frmMultipleNewRecipes)
@@ -103,7 +99,7 @@ Public Class RecipeTests
                           oForm.mnu_ConsecutiveNumber.PerformClick()
                           oForm.btnForward.PerformClick()
                       End Sub)
-            Assert.EndsWith("NEW_RECIPE (4), Batch 5-1 (5), Batch 6-2 (6)", RecipeNames(oMain))
+            Assert.EndsWith("NEW_RECIPE (4), Batch 5-1 (5), Batch 6-2 (6)", oMain.RecipeNames())
             oMain.Dispose()
         End Using
     End Sub
@@ -118,7 +114,7 @@ Public Class RecipeTests
                 oMain.Invoke("ToolBar_Recipes_ButtonClick", oMain.ToolBar_Recipes, New ToolBarButtonClickEventArgs(oMain.tbbtn_DeleteSelectedRecipe))
                 Pump()
             Next
-            Assert.Equal("Mixer fast (3)", RecipeNames(oMain))
+            Assert.Equal("Mixer fast (3)", oMain.RecipeNames())
             Assert.Contains(GetLangText(modLangSpecificMassages.e_TextIdentifier.RECIPE_DELETE_NOT_ALLOWED, "en"), oCloser.Messages)
             Assert.Equal(1, CType(oMain.Field("o_RecipeCollection"), clsRecipeCollection).RecipesCollection.Cast(Of Object)().OfType(Of clsRecipe)().Count())
             oMain.Dispose()

@@ -32,6 +32,10 @@ Public Class MainHarness
     Public Function SelectedText() As String
         Return tree_Recipes.SelectedNode.Text
     End Function
+
+    Public Function RecipeNames() As String
+        Return String.Join(", ", tree_Recipes.Nodes(0).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
+    End Function
 End Class
 
 ''' <summary>
