@@ -1,7 +1,7 @@
 Public Class ConnectTests
 
     Private Sub ClickConnect(ByVal oMain As MainHarness)
-        oMain.Invoke("ToolBar1_ButtonClick", oMain.ToolBar1, New ToolBarButtonClickEventArgs(oMain.tbbtn_Connect))
+        oMain.CallPrivate("ToolBar1_ButtonClick", oMain.ToolBar1, New ToolBarButtonClickEventArgs(oMain.tbbtn_Connect))
     End Sub
 
     <Fact>

@@ -5,7 +5,7 @@ Public Class DeleteMultipleTests
     ''' Forward, and returns the recipes left in the tree.
     ''' </summary>
     Private Function DeleteMultiple(ByVal oMain As MainHarness, ByVal oInDialog As Action(Of frmDeleteMultipleRecipes)) As String
-        WithModal(Sub() oMain.Invoke("ToolBar_Recipes_ButtonClick", oMain.ToolBar_Recipes, New ToolBarButtonClickEventArgs(oMain.tbbtn_DeleteMultipleRecipes)),
+        WithModal(Sub() oMain.CallPrivate("ToolBar_Recipes_ButtonClick", oMain.ToolBar_Recipes, New ToolBarButtonClickEventArgs(oMain.tbbtn_DeleteMultipleRecipes)),
                   Sub(oDialog)
                       oInDialog(CType(oDialog, frmDeleteMultipleRecipes))
                       CType(oDialog, frmDeleteMultipleRecipes).btnForward.PerformClick()

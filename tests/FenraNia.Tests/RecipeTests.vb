@@ -6,12 +6,12 @@ Public Class RecipeTests
     Private Sub SelectField(ByVal oMain As MainHarness, ByVal iRecipe As Integer, ByVal iField As Integer)
         oMain.tree_Recipes.SelectedNode = oMain.tree_Recipes.Nodes(0).Nodes(iRecipe)
         oMain.lv_RecipeData.Items(iField).Selected = True
-        oMain.Invoke("lv_RecipeData_Click", oMain.lv_RecipeData, EventArgs.Empty)
+        oMain.CallPrivate("lv_RecipeData_Click", oMain.lv_RecipeData, EventArgs.Empty)
     End Sub
 
     Private Sub EditLabel(ByVal oMain As MainHarness, ByVal sMenu As String, ByVal sLabel As String)
         CType(GetType(frmMain).GetProperty(sMenu, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(oMain, Nothing), MenuItem).PerformClick()
-        oMain.Invoke("tree_Recipes_AfterLabelEdit", oMain.tree_Recipes, New NodeLabelEditEventArgs(oMain.tree_Recipes.SelectedNode, sLabel))
+        oMain.CallPrivate("tree_Recipes_AfterLabelEdit", oMain.tree_Recipes, New NodeLabelEditEventArgs(oMain.tree_Recipes.SelectedNode, sLabel))
     End Sub
 
     <Fact>
@@ -42,7 +42,7 @@ Public Class RecipeTests
             Dim oMain As MainHarness = StartMain(oCloser, SampleProject())
             SelectField(oMain, 0, 0)
             oMain.txt_RecipeDataField.Text = "501"
-            oMain.Invoke("txt_RecipeDataField_KeyUp", oMain.txt_RecipeDataField, New KeyEventArgs(Keys.Enter))
+            oMain.CallPrivate("txt_RecipeDataField_KeyUp", oMain.txt_RecipeDataField, New KeyEventArgs(Keys.Enter))
             Pump()
             Assert.Contains(oCloser.Messages, Function(s) s.StartsWith("The value you entered is out of bounds."))
             Assert.Equal("100", oMain.lv_RecipeData.Items(0).SubItems(1).Text)
@@ -51,7 +51,7 @@ Public Class RecipeTests
                                  oMain.txt_RecipeDataField.Text = sText
                                  oMain.txt_RecipeDataField.SelectionStart = sText.Length
                                  oMain.txt_RecipeDataField.SelectionLength = 0
-                                 oMain.Invoke("txt_RecipeDataField_KeyDown", oMain.txt_RecipeDataField, New KeyEventArgs(oKey))
+                                 oMain.CallPrivate("txt_RecipeDataField_KeyDown", oMain.txt_RecipeDataField, New KeyEventArgs(oKey))
                                  Return CBool(oMain.Field("bInterceptKey"))
                              End Function
             Assert.False(Intercepts(Keys.D5, "4"))
@@ -87,9 +87,9 @@ Public Class RecipeTests
     Public Sub NewRecipesTakeTheNextFreeNumbersAndTheNamingConvention()
         Using oCloser As New MessageCloser
             Dim oMain As MainHarness = StartMain(oCloser, SampleProject())
-            oMain.Invoke("ToolBar_Recipes_ButtonClick", oMain.ToolBar_Recipes, New ToolBarButtonClickEventArgs(oMain.tbbtn_OneNewRecipe))
+            oMain.CallPrivate("ToolBar_Recipes_ButtonClick", oMain.ToolBar_Recipes, New ToolBarButtonClickEventArgs(oMain.tbbtn_OneNewRecipe))
             Assert.Contains("Mixer fast (3), NEW_RECIPE (4)", oMain.RecipeNames())
-            WithModal(Sub() oMain.Invoke("ToolBar_Recipes_ButtonClick", oMain.ToolBar_Recipes, New ToolBarButtonClickEventArgs(oMain.tbbtn_MultipleNewRecipes)),
+            WithModal(Sub() oMain.CallPrivate("ToolBar_Recipes_ButtonClick", oMain.ToolBar_Recipes, New ToolBarButtonClickEventArgs(oMain.tbbtn_MultipleNewRecipes)),
                       Sub(oDialog)
                           Dim oForm As frmMultipleNewRecipes = CType(oDialog, frmMultipleNewRecipes)
                           oForm.numRecipesToCreate.Value = 2
@@ -111,7 +111,7 @@ Public Class RecipeTests
             oCloser.Answer = DialogResult.Yes
             For Each iRecipe As Integer In New Integer() {1, 0, 0}
                 oMain.tree_Recipes.SelectedNode = oMain.tree_Recipes.Nodes(0).Nodes(iRecipe)
-                oMain.Invoke("ToolBar_Recipes_ButtonClick", oMain.ToolBar_Recipes, New ToolBarButtonClickEventArgs(oMain.tbbtn_DeleteSelectedRecipe))
+                oMain.CallPrivate("ToolBar_Recipes_ButtonClick", oMain.ToolBar_Recipes, New ToolBarButtonClickEventArgs(oMain.tbbtn_DeleteSelectedRecipe))
                 Pump()
             Next
             Assert.Equal("Mixer fast (3)", oMain.RecipeNames())
@@ -136,7 +136,7 @@ Public Class RecipeTests
             Assert.Equal(sImage, oRecipe.GetFieldClass("1").GetInfoClass("en").PictureFile)
 
             Dim iBigWidth As Integer = 0
-            WithModal(Sub() oMain.Invoke("pic_RecipeGfx_DoubleClick", oMain.pic_RecipeGfx, EventArgs.Empty),
+            WithModal(Sub() oMain.CallPrivate("pic_RecipeGfx_DoubleClick", oMain.pic_RecipeGfx, EventArgs.Empty),
                       Sub(oDialog) iBigWidth = CType(oDialog, frmBigDescriptiveImage).DescriptiveImage.Width)
             Assert.Equal(40, iBigWidth)
             oMain.Dispose()

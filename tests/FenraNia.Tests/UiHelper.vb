@@ -21,7 +21,7 @@ Public Class MainHarness
         MyBase.OnClosing(e)
     End Sub
 
-    Public Function Invoke(ByVal sMethod As String, ParamArray args() As Object) As Object
+    Public Function CallPrivate(ByVal sMethod As String, ParamArray args() As Object) As Object
         Return GetType(frmMain).InvokeMember(sMethod, BindingFlags.InvokeMethod Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance, Nothing, Me, args)
     End Function
 
