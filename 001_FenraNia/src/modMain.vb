@@ -10,7 +10,9 @@ Module modMain
 
         Dim oMain As New frmMain
         If args.Length > 0 Then oMain.InitRecipeFile = args(0)
-        Application.Run(oMain)
+        ' Run modally: Mono's Application.Run fails on a main form that its Load closes, as the
+        ' refused licence check does, while ShowDialog ends cleanly.
+        oMain.ShowDialog()
     End Sub
 
 End Module
