@@ -266,48 +266,15 @@ Public Class frmDeleteMultipleRecipes
                             Exit Sub
                         End If
 
-                        ' go to Page 2 of Wizard
-                        Panel2.Visible = True
-                        Panel1.Visible = False
-                        iWizardStep = CShort(iWizardStep + 1)
-
-                        ' Disable Forward button
-                        btnForward.Visible = False
-                        ' remove width of forward button from Back button
-                        btnCancel.Left = btnForward.Left
-                        ' Disable Back Button to prevent closing the form during storage
-                        btnCancel.Enabled = False
-                        ' Give User Information through which section the Form is running
-                        Select Case oSettings.CultureInfo
-                            Case "de"
-                                ' Change text of Button "Close"
-                                btnCancel.Text = "Schließen"
-                                txtProgress.AppendText("Löschen, Feldwerte:" + vbNewLine)
-                            Case "en"
-                                btnCancel.Text = "Close"
-                                txtProgress.AppendText("Deleting, Field values:" + vbNewLine)
-                        End Select
+                        Dim sConditions As String = ""
                         For Each sFieldValue As String() In coFieldValues
-                            txtProgress.AppendText(sFieldValue(0) + " = " + sFieldValue(1) + vbNewLine)
+                            sConditions &= vbNewLine + sFieldValue(0) + " = " + sFieldValue(1)
                         Next
-                        txtProgress.AppendText("*****************************************" + vbNewLine)
-                        ' Scroll down to actual position
-                        txtProgress.SelectionStart = txtProgress.TextLength - 1
-                        txtProgress.ScrollToCaret()
+                        ShowProgressPage("Löschen, Feldwerte:" + sConditions, "Deleting, Field values:" + sConditions)
 
                         ' Delete the Recipes holding the field values
                         oMainInstance.DeleteMultipleRecipesWithFieldValues(coFieldValues)
-                        Select Case oSettings.CultureInfo
-                            Case "de"
-                                txtProgress.AppendText("Fertig !")
-                            Case "en"
-                                txtProgress.AppendText("Done !")
-                        End Select
-                        ' Scroll down to actual position
-                        txtProgress.SelectionStart = txtProgress.TextLength - 1
-                        txtProgress.ScrollToCaret()
-                        ' Enable Back Button to enable again closing
-                        btnCancel.Enabled = True
+                        ShowDone()
                     Case e_DeleteMethod.SearchPattern
                         Select Case True
                             ' The regular-expression option is validated first. The wildcard
@@ -347,48 +314,11 @@ Public Class frmDeleteMultipleRecipes
                                     Exit Sub
                                 End If
 
-                                ' go to Page 2 of Wizard
-                                Panel2.Visible = True
-                                Panel1.Visible = False
-                                iWizardStep = CShort(iWizardStep + 1)
-
-                                ' Disable Forward button
-                                btnForward.Visible = False
-                                ' remove width of forward button from Back button
-                                btnCancel.Left = btnForward.Left
-                                ' Disable Back Button to prevent closing the form during storage
-                                btnCancel.Enabled = False
-                                ' Give User Information through which section the Form is running
-                                Select Case oSettings.CultureInfo
-                                    Case "de"
-                                        ' Change text of Button "Close"
-                                        btnCancel.Text = "Schließen"
-                                        txtProgress.AppendText("Löschen, Regular Expression: " + txt_SearchPattern.Text + vbNewLine)
-                                        txtProgress.AppendText("*****************************************" + vbNewLine)
-                                    Case "en"
-                                        btnCancel.Text = "Close"
-                                        txtProgress.AppendText("Deleting, Regular Expression: " + txt_SearchPattern.Text + ")" + vbNewLine)
-                                        txtProgress.AppendText("*****************************************" + vbNewLine)
-                                End Select
-                                ' Scroll down to actual position
-                                txtProgress.SelectionStart = txtProgress.TextLength - 1
-                                txtProgress.ScrollToCaret()
+                                ShowProgressPage("Löschen, Regular Expression: " + txt_SearchPattern.Text, "Deleting, Regular Expression: " + txt_SearchPattern.Text + ")")
 
                                 ' Delete the Recipes with search pattern
                                 oMainInstance.DeleteMultipleRecipesWithSearchPattern(CStr(Me.txt_SearchPattern.Text), frmMain.e_SearchMethod.RegularExpression, chkSearchPattern_CaseSensitive.Checked)
-                                ' Enable Back Button to enable again closing
-                                btnCancel.Enabled = True
-                                Select Case oSettings.CultureInfo
-                                    Case "de"
-                                        txtProgress.AppendText("Fertig !")
-                                    Case "en"
-                                        txtProgress.AppendText("Done !")
-                                End Select
-                                ' Scroll down to actual position
-                                txtProgress.SelectionStart = txtProgress.TextLength - 1
-                                txtProgress.ScrollToCaret()
-                                ' Enable Back Button to enable again closing
-                                btnCancel.Enabled = True
+                                ShowDone()
                             Case rdo_SearchPattern_Wildcard.Checked
                                 ' reset ProgressBar
                                 prgBarRecipeDelete.Value = 0
@@ -409,55 +339,66 @@ Public Class frmDeleteMultipleRecipes
                                     Exit Sub
                                 End If
 
-                                ' go to Page 2 of Wizard
-                                Panel2.Visible = True
-                                Panel1.Visible = False
-                                iWizardStep = CShort(iWizardStep + 1)
-
-                                ' Disable Forward button
-                                btnForward.Visible = False
-                                ' remove width of forward button from Back button
-                                btnCancel.Left = btnForward.Left
-                                ' Disable Back Button to prevent closing the form during storage
-                                btnCancel.Enabled = False
-                                ' Give User Information through which section the Form is running
-                                Select Case oSettings.CultureInfo
-                                    Case "de"
-                                        ' Change text of Button "Close"
-                                        btnCancel.Text = "Schließen"
-                                        txtProgress.AppendText("Löschen, Wildcard-Muster: " + txt_SearchPattern.Text + vbNewLine)
-                                        txtProgress.AppendText("*****************************************" + vbNewLine)
-                                    Case "en"
-                                        btnCancel.Text = "Close"
-                                        txtProgress.AppendText("Deleting, Wildcard Pattern: " + txt_SearchPattern.Text + ")" + vbNewLine)
-                                        txtProgress.AppendText("*****************************************" + vbNewLine)
-                                End Select
-                                ' Scroll down to actual position
-                                txtProgress.SelectionStart = txtProgress.TextLength - 1
-                                txtProgress.ScrollToCaret()
+                                ShowProgressPage("Löschen, Wildcard-Muster: " + txt_SearchPattern.Text, "Deleting, Wildcard Pattern: " + txt_SearchPattern.Text + ")")
 
                                 ' Delete recipes with search pattern
                                 oMainInstance.DeleteMultipleRecipesWithSearchPattern(CStr(Me.txt_SearchPattern.Text), frmMain.e_SearchMethod.WildcardPattern, chkSearchPattern_CaseSensitive.Checked)
-                                ' Enable Back Button to enable again closing
-                                btnCancel.Enabled = True
-                                Select Case oSettings.CultureInfo
-                                    Case "de"
-                                        txtProgress.AppendText("Fertig !")
-                                    Case "en"
-                                        txtProgress.AppendText("Done !")
-                                End Select
-                                ' Scroll down to actual position
-                                txtProgress.SelectionStart = txtProgress.TextLength - 1
-                                txtProgress.ScrollToCaret()
-
-                                ' Enable Back Button to enable again closing
-                                btnCancel.Enabled = True
+                                ShowDone()
 
                         End Select
                 End Select
             Case 2
 
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' Goes to page 2 of the wizard and writes the delete conditions, in the settings' language.
+    ''' </summary>
+    Private Sub ShowProgressPage(ByVal sConditions_de As String, ByVal sConditions_en As String)
+        ' go to Page 2 of Wizard
+        Panel2.Visible = True
+        Panel1.Visible = False
+        iWizardStep = CShort(iWizardStep + 1)
+
+        ' Disable Forward button
+        btnForward.Visible = False
+        ' remove width of forward button from Back button
+        btnCancel.Left = btnForward.Left
+        ' Disable Back Button to prevent closing the form during storage
+        btnCancel.Enabled = False
+        ' Give User Information through which section the Form is running
+        Select Case oSettings.CultureInfo
+            Case "de"
+                ' Change text of Button "Close"
+                btnCancel.Text = "Schließen"
+                txtProgress.AppendText(sConditions_de + vbNewLine)
+                txtProgress.AppendText("*****************************************" + vbNewLine)
+            Case "en"
+                btnCancel.Text = "Close"
+                txtProgress.AppendText(sConditions_en + vbNewLine)
+                txtProgress.AppendText("*****************************************" + vbNewLine)
+        End Select
+        ' Scroll down to actual position
+        txtProgress.SelectionStart = txtProgress.TextLength - 1
+        txtProgress.ScrollToCaret()
+    End Sub
+
+    ''' <summary>
+    ''' Ends the progress page once the recipes are deleted.
+    ''' </summary>
+    Private Sub ShowDone()
+        Select Case oSettings.CultureInfo
+            Case "de"
+                txtProgress.AppendText("Fertig !")
+            Case "en"
+                txtProgress.AppendText("Done !")
+        End Select
+        ' Scroll down to actual position
+        txtProgress.SelectionStart = txtProgress.TextLength - 1
+        txtProgress.ScrollToCaret()
+        ' Enable Back Button to enable again closing
+        btnCancel.Enabled = True
     End Sub
 
     ''' <summary>
