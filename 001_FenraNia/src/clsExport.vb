@@ -91,6 +91,8 @@ Public Class clsExport
             Catch ex As ZipException
                 MessageBox.Show(ex.Message, "Exception", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
+            Finally
+                s.Close()
             End Try
             Return True
         Else
@@ -160,6 +162,7 @@ Public Class clsExport
 
 
         RaiseEvent ZipFileCreated(sDestFile)
+        Return True
     End Function
 
     Private Sub RecursiveZip(ByVal sSrcDir As String, ByVal sArchiveRootPath As String, ByVal objCRC32 As Crc32, ByVal strmZipOutputStream As ZipOutputStream)

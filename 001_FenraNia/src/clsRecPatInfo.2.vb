@@ -103,11 +103,16 @@ Public Class clsRecipe
         Dim oFieldInfo As New clsRecPatInfo
         Dim sKey As String
         sKey = sRecipeID & "|" & sCultureInfo
-        oFieldInfo = CType(glbRecPatInfoCollection.Item(sKey), clsRecPatInfo)
+        Try
+            oFieldInfo = CType(glbRecPatInfoCollection.Item(sKey), clsRecPatInfo)
+        Catch
+            Return False
+        End Try
         sName = oFieldInfo.Name
         sDescription = oFieldInfo.Description
         sPictureFile = oFieldInfo.PictureFile
         oFieldInfo = Nothing
+        Return True
     End Function
 
     ''' <summary>
@@ -191,7 +196,7 @@ Public Class clsRecipe
             glbFieldCollection.Remove(oFieldClass.ID)
         End If
         glbFieldCollection.Add(oFieldClass, oFieldClass.ID)
-
+        Return True
     End Function
 
     Public Function GetAllInfos() As Collection

@@ -554,6 +554,8 @@ Public Class clsRecipeCollection
 
         Try
             Dim oRecipe As clsRecipe = CType(glbRecipesCollection.Item(sRecipeID), clsRecipe) 'get the desired recipe out of the collection
+            ' A new ID already used by another entry returns False and leaves the recipe as it was.
+            If sNewRecipeID <> "" AndAlso glbRecipesCollection.Contains(sNewRecipeID) AndAlso Not glbRecipesCollection.Item(sNewRecipeID) Is oRecipe Then Return False
             glbRecipesCollection.Remove(sRecipeID) 'remove the recipe from the recipe collection
 
             Dim oCurField As clsField
@@ -571,7 +573,6 @@ Public Class clsRecipeCollection
             End If
 
             
-            ' A new ID already in use makes Add throw and the method returns False.
             glbRecipesCollection.Add(oRecipe, oRecipe.ID)
 
 
@@ -639,8 +640,9 @@ Public Class clsRecipeCollection
             ' 1,000,000,000. Randomize reseeds from the timer on every retry.
             lTempUniqueID = CInt(Int(1000000000 * Rnd() + 1))
             sTempUniqueRecipeID = CStr(lTempUniqueID)
+            oTempRecipe = Nothing
             Try
-                ' Item throws for a free key, leaving oTempRecipe unset, which ends the loop. An
+                ' Item throws for a free key, leaving oTempRecipe Nothing, which ends the loop. An
                 ' existing key repeats the draw.
                 oTempRecipe = CType(glbRecipesCollection.Item(sTempUniqueRecipeID), clsRecipe)
             Catch

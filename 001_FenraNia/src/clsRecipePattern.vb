@@ -176,6 +176,7 @@ Public Class clsRecipePattern
         End If
 
         glbFieldCollection.Add(oFieldClass, oFieldClass.ID)
+        Return True
     End Function
 
     Public Function AddInfo(ByVal oRecPatInfo As clsRecPatInfo) As Boolean

@@ -225,7 +225,7 @@ Public Class frmDeleteMultipleRecipes
                                     txtProgress.AppendText("Deleting recipe number " + i.ToString + vbNewLine)
                             End Select
                             ' Scroll down to actual position
-                            txtProgress.SelectionStart = txtProgress.TextLength - 1
+                            txtProgress.SelectionStart = Math.Max(0, txtProgress.TextLength - 1)
                             txtProgress.ScrollToCaret()
                             ' Delete Recipe
                             oMainInstance.DeleteRecipeByRecipeNumber(i)
@@ -380,7 +380,7 @@ Public Class frmDeleteMultipleRecipes
                 txtProgress.AppendText("*****************************************" + vbNewLine)
         End Select
         ' Scroll down to actual position
-        txtProgress.SelectionStart = txtProgress.TextLength - 1
+        txtProgress.SelectionStart = Math.Max(0, txtProgress.TextLength - 1)
         txtProgress.ScrollToCaret()
     End Sub
 
@@ -395,7 +395,7 @@ Public Class frmDeleteMultipleRecipes
                 txtProgress.AppendText("Done !")
         End Select
         ' Scroll down to actual position
-        txtProgress.SelectionStart = txtProgress.TextLength - 1
+        txtProgress.SelectionStart = Math.Max(0, txtProgress.TextLength - 1)
         txtProgress.ScrollToCaret()
         ' Enable Back Button to enable again closing
         btnCancel.Enabled = True
@@ -464,7 +464,7 @@ Public Class frmDeleteMultipleRecipes
                 txtProgress.AppendText("Deleting: " + sRecipename & "(" & sRecipeNumber & ")" + vbNewLine)
         End Select
         ' Scroll down to actual position
-        txtProgress.SelectionStart = txtProgress.TextLength - 1
+        txtProgress.SelectionStart = Math.Max(0, txtProgress.TextLength - 1)
         txtProgress.ScrollToCaret()
         Try
             ' Increase ProgressBar

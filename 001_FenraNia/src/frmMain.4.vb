@@ -212,14 +212,17 @@ Partial Public Class frmMain
             Select Case MessageBox.Show(GetLangText(RECIPEFILE_NOT_SAVED, o_Settings.CultureInfo), _
                                         GetLangText(RECIPEFILE_NOT_SAVED_HEADER, o_Settings.CultureInfo), _
                                         MessageBoxButtons.YesNo, MessageBoxIcon.Information)
-                ' Only Yes saves. No, or any other answer, closes without saving, and the close is
-                ' never cancelled.
+                ' Only Yes saves. No, or any other answer, closes without saving. Cancelling the
+                ' save dialog cancels the close, so the changes stay.
                 Case DialogResult.Yes
                     'Check if file has been saved until now
                     If o_Settings.ActualProjectFilename = "" Then
                         ' start with save dialogue
                         If sfd_RecipesFile.ShowDialog(Me) = DialogResult.OK Then
                             SaveRecipesFile(sfd_RecipesFile.FileName)
+                        Else
+                            e.Cancel = True
+                            Exit Sub
                         End If
                     Else
                         'save under filename in Settings

@@ -34,7 +34,9 @@ Partial Public Class frmMain
         Select Case Mode
             Case UpdateRecipeTreeMode.Local
                 ' With one root, the node is reused if it matches; otherwise the missing root is
-                ' added as a second one. With more than two roots, nothing is added or cleared.
+                ' added, the local one before the online one, since the other handlers take the
+                ' first root for the local recipes. With more than two roots, nothing is added or
+                ' cleared.
                 If tree_Recipes.GetNodeCount(False) = 1 Then
                     If tree_Recipes.Nodes.Item(0) IsNot Nothing Then
                         If tree_Recipes.Nodes.Item(0).Text = sLOCAL_RECIPES Then
@@ -43,18 +45,14 @@ Partial Public Class frmMain
                             Dim tn_Local As New TreeNode(sLOCAL_RECIPES)
                             tn_Local.ImageIndex = 0
                             tn_Local.SelectedImageIndex = 0
-                            tree_Recipes.Nodes.Add(tn_Local)
+                            tree_Recipes.Nodes.Insert(0, tn_Local)
                         End If
                     End If
                 ElseIf tree_Recipes.GetNodeCount(False) = 2 Then
-                    If tree_Recipes.Nodes.Item(0) IsNot Nothing Then
-                        If tree_Recipes.Nodes.Item(0).Text = sLOCAL_RECIPES Then
-                            tree_Recipes.Nodes.Item(0).Nodes.Clear()
-                        End If
-                    ElseIf tree_Recipes.Nodes.Item(1) IsNot Nothing Then
-                        If tree_Recipes.Nodes.Item(1).Text = sLOCAL_RECIPES Then
-                            tree_Recipes.Nodes.Item(1).Nodes.Clear()
-                        End If
+                    If tree_Recipes.Nodes.Item(0) IsNot Nothing AndAlso tree_Recipes.Nodes.Item(0).Text = sLOCAL_RECIPES Then
+                        tree_Recipes.Nodes.Item(0).Nodes.Clear()
+                    ElseIf tree_Recipes.Nodes.Item(1) IsNot Nothing AndAlso tree_Recipes.Nodes.Item(1).Text = sLOCAL_RECIPES Then
+                        tree_Recipes.Nodes.Item(1).Nodes.Clear()
                     End If
                 ElseIf tree_Recipes.GetNodeCount(False) < 1 Then
                     Dim tn_Local As New TreeNode(sLOCAL_RECIPES)
@@ -75,14 +73,10 @@ Partial Public Class frmMain
                         End If
                     End If
                 ElseIf tree_Recipes.GetNodeCount(False) = 2 Then
-                    If tree_Recipes.Nodes.Item(0) IsNot Nothing Then
-                        If tree_Recipes.Nodes.Item(0).Text = sONLINE_RECIPES Then
-                            tree_Recipes.Nodes.Item(0).Nodes.Clear()
-                        End If
-                    ElseIf tree_Recipes.Nodes.Item(1) IsNot Nothing Then
-                        If tree_Recipes.Nodes.Item(1).Text = sONLINE_RECIPES Then
-                            tree_Recipes.Nodes.Item(1).Nodes.Clear()
-                        End If
+                    If tree_Recipes.Nodes.Item(0) IsNot Nothing AndAlso tree_Recipes.Nodes.Item(0).Text = sONLINE_RECIPES Then
+                        tree_Recipes.Nodes.Item(0).Nodes.Clear()
+                    ElseIf tree_Recipes.Nodes.Item(1) IsNot Nothing AndAlso tree_Recipes.Nodes.Item(1).Text = sONLINE_RECIPES Then
+                        tree_Recipes.Nodes.Item(1).Nodes.Clear()
                     End If
                 ElseIf tree_Recipes.GetNodeCount(False) < 1 Then
                     Dim tn_Local As New TreeNode(sONLINE_RECIPES)
@@ -96,6 +90,7 @@ Partial Public Class frmMain
         tree_Recipes.HideSelection = False
 
         sRecipeName = ""
+        Dim oModeRoot As TreeNode = GetRootNode(If(Mode = UpdateRecipeTreeMode.Local, sLOCAL_RECIPES, sONLINE_RECIPES))
         For Each o_Instance In coRecipes
             If TypeOf o_Instance Is clsRecipe Then
                 'Eintragen des Rezeptnamens
@@ -113,8 +108,8 @@ Partial Public Class frmMain
                 New_Node.Tag = o_Info.OriginTagID & "|" & o_Info.CultureInfo
                 New_Node.ImageIndex = 2
                 New_Node.SelectedImageIndex = 3
-                ' Recipes always go under the first root node, in either mode.
-                tree_Recipes.Nodes.Item(0).Nodes.Add(New_Node)
+                ' Recipes go under the root node of the mode.
+                oModeRoot.Nodes.Add(New_Node)
                 New_Node = Nothing
             ElseIf TypeOf o_Instance Is String Then
                 sPatternName = CStr(o_Instance)
@@ -138,6 +133,8 @@ Partial Public Class frmMain
         frmDialog.SetSettingsClass(o_Settings)
         frmDialog.SetGlobalMethodsClass(o_GlobalMethods)
         frmDialog.ShowDialog(Me)
+        ' The dialog ends by hiding itself, after which Mono leaves this form disabled.
+        Me.Enabled = True
         'Soll-Index einlesen
         If frmDialog.PatternSelected Then
             o_Pattern = frmDialog.SelectedPattern
@@ -325,12 +322,15 @@ Partial Public Class frmMain
             End Try
         End While
         'So, nun kann man versuchen einen Namen aus der Namensliste zu holen
-        If tree_Recipes.Nodes(0).Nodes(0) IsNot Nothing Then
+        ' Without a recipe under the root there is none to copy, and no recipe is made.
+        If tree_Recipes.Nodes(0).Nodes.Count > 0 Then
             'kann noch nicht aus der Liste geholt werden, muss also neu erstellt werden
             sTempArray = Split(tree_Recipes.Nodes(0).Nodes(0).Tag.ToString(), "|")
             Src_Recipe = CType(o_RecipeCollection.RecipesCollection(sTempArray(0)), clsRecipe)
 
             o_RecipeCollection.NewRecipe(Src_Recipe, sNewItemname, New_Recipe)
+        Else
+            Exit Sub
         End If
 
         'Iteminformationen auslesen

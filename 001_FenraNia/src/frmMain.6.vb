@@ -160,7 +160,7 @@ Partial Public Class frmMain
 
         For i16Node As Short = 0 To i
             If tree_Recipes.Nodes(i16Node).Text = sNodename Then
-                oResult = tree_Recipes.Nodes(0)
+                oResult = tree_Recipes.Nodes(i16Node)
                 Exit For
             End If
         Next
@@ -547,10 +547,12 @@ Partial Public Class frmMain
             End Select
 
             ' Without a project file name the user picks one; cancelling that dialog saves
-            ' nothing.
+            ' nothing and keeps the project open.
             If o_Settings.ActualProjectFilename = "" Then
                 If sfd_RecipesFile.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                     SaveRecipesFile(sfd_RecipesFile.FileName)
+                Else
+                    Exit Sub
                 End If
             Else
                 SaveRecipesFile(o_Settings.ActualProjectFilename)

@@ -165,18 +165,18 @@ Partial Public Class frmMain
 			Dim oInfo As clsRecPatInfo
 			Dim oRecipe As clsRecipe
 
-			'Get pattern profile number from the node tags
-			aTaginfo = Split(tree_Recipes.SelectedNode.Tag, "|")
-			sRecipeName = aTaginfo(0)
-			sCultureName = aTaginfo(1)
 			sFieldName = ""
 
 			If Not tree_Recipes.SelectedNode Is Nothing Then
+				'Get pattern profile number from the node tags
+				aTaginfo = Split(tree_Recipes.SelectedNode.Tag, "|")
+				sRecipeName = aTaginfo(0)
+				sCultureName = aTaginfo(1)
 				oRecipe = o_RecipeCollection.GetRecipe(sRecipeName)
 			End If
 
 			' Recipe Data ListView content changed.
-			If lv_RecipeData.SelectedItems.Count > 0 Then
+			If Not oRecipe Is Nothing And lv_RecipeData.SelectedItems.Count > 0 Then
 
 				' The first part of the list item tag is the field name.
 				aTaginfo = Split(lv_RecipeData.SelectedItems(0).Tag, "|")
@@ -222,11 +222,11 @@ Partial Public Class frmMain
 
 		If lv_RecipeData.SelectedItems.Count < 1 Then
 			For i = 0 To iChangeRecipeNumber
-				menu_TreeContext.MenuItems(i).Visible = False
+				menu_ListViewContext.MenuItems(i).Visible = False
 			Next
 		Else
 			For i = 0 To iChangeRecipeNumber
-				menu_TreeContext.MenuItems(i).Visible = True
+				menu_ListViewContext.MenuItems(i).Visible = True
 			Next
 		End If
 
@@ -245,10 +245,9 @@ Partial Public Class frmMain
 
 			o_Settings.ActualProjectFilename = sfd_RecipesFile.FileName
 			SaveRecipesFile(sfd_RecipesFile.FileName)
+			SetFileChangedInfo(False)
 
 		End If
-
-		SetFileChangedInfo(False)
 
 
 	End Sub

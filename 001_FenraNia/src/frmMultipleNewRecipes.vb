@@ -184,7 +184,7 @@ Public Class frmMultipleNewRecipes
 
 
                     ' SCROLL TO END OF TEXTBOX
-                    Me.txtProgress.SelectionStart = Me.txtProgress.TextLength - 1
+                    Me.txtProgress.SelectionStart = Math.Max(0, Me.txtProgress.TextLength - 1)
                     Me.txtProgress.ScrollToCaret()
 
                     ' SET PROGRESSION
@@ -208,7 +208,7 @@ Public Class frmMultipleNewRecipes
                     Me.txtProgress.AppendText("Done !")
             End Select
 
-            Me.txtProgress.SelectionStart = Me.txtProgress.TextLength - 1
+            Me.txtProgress.SelectionStart = Math.Max(0, Me.txtProgress.TextLength - 1)
             Me.txtProgress.ScrollToCaret()
             Me.btnCancel.Enabled = True
 

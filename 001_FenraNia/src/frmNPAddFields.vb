@@ -70,9 +70,11 @@ Public Class frmNPAddFields
     End Sub
 
     Private Sub btnCreatePattern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreatePattern.Click
-        SavePattern()
-        oNewPattern = Nothing
-        Me.Close()
+        ' A failed save keeps the form open with its fields.
+        If SavePattern() Then
+            oNewPattern = Nothing
+            Me.Close()
+        End If
     End Sub
 
     Private Function SavePattern() As Boolean

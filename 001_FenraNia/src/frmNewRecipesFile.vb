@@ -130,6 +130,7 @@ Public Class frmNewRecipesFile
         Dim oPatterns As Collection = Nothing
         Dim oField As clsField = Nothing
         Dim sName, sPicture, sDescription, sCultureInfo As String
+        Dim sAppVersion As String = ""
         Dim Node2, Node3, InnerNode As System.Xml.XmlNode
 
         sName = ""
@@ -230,14 +231,16 @@ Public Class frmNewRecipesFile
                         End If
 
                     Next
-                ElseIf Node.Name = "GlobalInfo" Then
-                    oPattern.SetCreatedWithAppVersion(Node.Attributes("CreatedWithAppVersion").Value)
-                End If
+                    oPattern.SetCreatedWithAppVersion(sAppVersion)
 
-                ' The collection is keyed by pattern ID. A duplicate ID, even from another file,
-                ' throws and ends parsing of this file. Patterns added before the error stay in
-                ' the collection.
-                Me.glbPatternCollection.Add(oPattern, oPattern.ID)
+                    ' The collection is keyed by pattern ID. A duplicate ID, even from another file,
+                    ' throws and ends parsing of this file. Patterns added before the error stay in
+                    ' the collection.
+                    Me.glbPatternCollection.Add(oPattern, oPattern.ID)
+                ElseIf Node.Name = "GlobalInfo" Then
+                    ' The version applies to the patterns that follow it in the file.
+                    sAppVersion = Node.Attributes("CreatedWithAppVersion").Value
+                End If
             Next
 
             bResult = True

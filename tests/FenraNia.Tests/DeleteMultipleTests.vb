@@ -68,7 +68,12 @@ Public Class DeleteMultipleTests
                                                                                       d.rdo_DeleteSearchPattern.Checked = True
                                                                                       d.txt_SearchPattern.Text = "*"
                                                                                   End Sub))
-            Assert.Contains(oCloser.Messages, Function(s) s.StartsWith("Your search pattern would delete all recipes"))
+            Assert.Equal("Mixer (1), Mill (2), Mixer fast (3)", DeleteMultiple(oMain, Sub(d)
+                                                                                      d.rdo_DeleteSearchPattern.Checked = True
+                                                                                      d.rdo_SearchPattern_RegularExpression.Checked = True
+                                                                                      d.txt_SearchPattern.Text = "M"
+                                                                                  End Sub))
+            Assert.Equal(2, oCloser.Messages.Where(Function(s) s.StartsWith("Your search pattern would delete all recipes")).Count())
             Assert.Equal("Mixer (1), Mixer fast (3)", DeleteMultiple(oMain, Sub(d)
                                                                             d.rdo_DeleteSearchPattern.Checked = True
                                                                             d.rdo_SearchPattern_RegularExpression.Checked = True

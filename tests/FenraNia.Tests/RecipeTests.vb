@@ -102,6 +102,19 @@ Public Class RecipeTests
             Assert.EndsWith("NEW_RECIPE (4), Batch 5-1 (5), Batch 6-2 (6)", oMain.RecipeNames())
             oMain.Dispose()
         End Using
+
+        ' A language without progress texts leaves the progress box empty.
+        Dim sProject As String = SampleProject()
+        IO.File.WriteAllText(sProject, IO.File.ReadAllText(sProject).Replace("CultureInfo=""en""", "CultureInfo=""fr"""))
+        Using oCloser As New MessageCloser
+            Dim oMain As MainHarness = StartMain(oCloser)
+            CType(oMain.Field("_o_Settings"), clsSettings).CultureInfo = "fr"
+            oMain.CallPrivate("LoadRecipesFile", sProject)
+            WithModal(Sub() oMain.CallPrivate("ToolBar_Recipes_ButtonClick", oMain.ToolBar_Recipes, New ToolBarButtonClickEventArgs(oMain.tbbtn_MultipleNewRecipes)),
+                      Sub(oDialog) CType(oDialog, frmMultipleNewRecipes).btnForward.PerformClick())
+            Assert.EndsWith("Mixer fast (3), NEW_RECIPE (4)", oMain.RecipeNames())
+            oMain.Dispose()
+        End Using
     End Sub
 
     <Fact>
@@ -139,6 +152,17 @@ Public Class RecipeTests
             WithModal(Sub() oMain.CallPrivate("pic_RecipeGfx_DoubleClick", oMain.pic_RecipeGfx, EventArgs.Empty),
                       Sub(oDialog) iBigWidth = CType(oDialog, frmBigDescriptiveImage).DescriptiveImage.Width)
             Assert.Equal(40, iBigWidth)
+
+            ' The list's menu offers the image only for a selected field, and with no recipe
+            ' selected the chosen image changes nothing.
+            oMain.CallPrivate("menu_ListViewContext_Popup", oMain.menu_ListViewContext, EventArgs.Empty)
+            Assert.True(oMain.MenuItem38.Visible)
+            oMain.tree_Recipes.SelectedNode = Nothing
+            WithFileDialog(oMain.ofd_DescriptiveImage, sImage, Sub() oMain.MenuItem38.PerformClick())
+            oMain.lv_RecipeData.Items(0).Selected = False
+            oMain.CallPrivate("menu_ListViewContext_Popup", oMain.menu_ListViewContext, EventArgs.Empty)
+            Assert.False(oMain.MenuItem38.Visible)
+            Assert.True(oMain.mnuTreeContext_NewRecipe.Visible)
             oMain.Dispose()
         End Using
     End Sub

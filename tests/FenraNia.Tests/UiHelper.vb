@@ -117,7 +117,8 @@ Public Module UiHelper
     End Sub
 
     ''' <summary>
-    ''' Runs oOpen, which shows the file dialog oDialog, and answers it with sFile.
+    ''' Runs oOpen, which shows the file dialog oDialog, and answers it with sFile, or cancels it
+    ''' when sFile is Nothing.
     ''' </summary>
     Public Sub WithFileDialog(ByVal oDialog As FileDialog, ByVal sFile As String, ByVal oOpen As Action)
         Dim oTimer As New Timer With {.Interval = 100}
@@ -126,6 +127,10 @@ Public Module UiHelper
         AddHandler oTimer.Tick, Sub()
                                     Dim oForm As Form = CType(GetType(FileDialog).GetField("form", oFlags).GetValue(oDialog), Form)
                                     If oForm Is Nothing OrElse Not oForm.Visible Then Return
+                                    If sFile Is Nothing Then
+                                        CType(GetType(FileDialog).GetField("cancelButton", oFlags).GetValue(oDialog), Button).PerformClick()
+                                        Return
+                                    End If
                                     ' The first answer may only change into the file's folder.
                                     iTries += 1
                                     CType(GetType(FileDialog).GetField("fileNameComboBox", oFlags).GetValue(oDialog), ComboBox).Text = If(iTries = 1, sFile, IO.Path.GetFileName(sFile))
