@@ -39,10 +39,12 @@ Module Module1
                         hwnd = argument_values(1)
 
                         'Make sure we're working on top level windows.
-                        current = GetWindow(CInt(window), GW_HWNDFIRST)
                         Do
+                            ' Each pass scans the windows afresh, from the first one beside the
+                            ' passed window, until that window is gone.
+                            current = GetWindow(CInt(hwnd), GW_HWNDFIRST)
                             Do While current <> 0
-                                ' A non-numeric hwnd makes CDbl throw, which goes to the Catch and
+                                ' A non-numeric hwnd makes CInt throw, which goes to the Catch and
                                 ' shows the manual-restart message.
                                 If current = CDbl(hwnd) Then Exit Do
                                 current = GetWindow(CInt(current), GW_HWNDNEXT)

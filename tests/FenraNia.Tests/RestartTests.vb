@@ -65,6 +65,29 @@ Public Class RestartTests
     End Sub
 
     <Fact>
+    Public Sub TheRestarterStartsTheProgramOnlyOnceTheWindowIsGone()
+        Dim sAppDir As String = ScriptFolder("app.sh")
+        SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "InstallDir", sAppDir)
+        SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "AppEXE", IO.Path.Combine(sAppDir, "app.sh"))
+        Dim oWindow As New Form
+        oWindow.Show()
+        Pump()
+        Dim oInfo As New ProcessStartInfo("mono", "MelvaRio.exe /ID:" & oWindow.Handle.ToString())
+        oInfo.WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory
+        oInfo.UseShellExecute = False
+        Dim oProcess As Process = Process.Start(oInfo)
+        Try
+            Threading.Thread.Sleep(3000)
+            Assert.False(IO.File.Exists(IO.Path.Combine(sAppDir, "started")))
+            oWindow.Close()
+            Pump()
+            Assert.True(WaitForFile(IO.Path.Combine(sAppDir, "started")))
+        Finally
+            If Not oProcess.WaitForExit(5000) Then oProcess.Kill()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TheRestarterRefusesADirectStartAndABadHandle()
         Assert.Equal("You cannot start this program directly.", RunRestarter("").Trim())
         Assert.StartsWith("An error occured while trying to restart the application" & Environment.NewLine & "Please restart it manually.", RunRestarter("/ID:abc"))
