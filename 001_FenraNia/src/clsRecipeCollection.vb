@@ -195,7 +195,9 @@ Public Class clsRecipeCollection
                 ElseIf oNode1.Name = "GlobalInfo" Then
                     'read the global info
                     Dim sVersionInfo() As String = Split(oNode1.Attributes("CreatedWithAppVersion").Value, ".")
-                    vglbCreatedWithAppVersion = New System.Version(CInt(sVersionInfo(0)), CInt(sVersionInfo(1)), CInt(sVersionInfo(2)), CInt(sVersionInfo(3)))
+                    ' A file saved without the global methods class has an empty version, which
+                    ' stays Nothing.
+                    If UBound(sVersionInfo) = 3 Then vglbCreatedWithAppVersion = New System.Version(CInt(sVersionInfo(0)), CInt(sVersionInfo(1)), CInt(sVersionInfo(2)), CInt(sVersionInfo(3)))
 
                 End If
             Next
@@ -353,6 +355,15 @@ Public Class clsRecipeCollection
             sglbFilename = sFilename
         Catch ex As Exception
             SaveRecipes = False
+            ' The writer is closed so that the file is released; an error while closing it is
+            ' part of the failure already reported below.
+            If Not glbXMLWriter Is Nothing Then
+                Try
+                    glbXMLWriter.Close()
+                Catch
+                End Try
+                glbXMLWriter = Nothing
+            End If
 
             System.Windows.Forms.MessageBox.Show("An exception has occured while trying to save the recipes file." & vbCrLf & ex.Message, "Critical Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
 

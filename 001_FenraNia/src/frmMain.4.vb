@@ -213,20 +213,20 @@ Partial Public Class frmMain
                                         GetLangText(RECIPEFILE_NOT_SAVED_HEADER, o_Settings.CultureInfo), _
                                         MessageBoxButtons.YesNo, MessageBoxIcon.Information)
                 ' Only Yes saves. No, or any other answer, closes without saving. Cancelling the
-                ' save dialog cancels the close, so the changes stay.
+                ' save dialog, or a failed save, cancels the close, so the changes stay.
                 Case DialogResult.Yes
                     'Check if file has been saved until now
                     If o_Settings.ActualProjectFilename = "" Then
                         ' start with save dialogue
                         If sfd_RecipesFile.ShowDialog(Me) = DialogResult.OK Then
-                            SaveRecipesFile(sfd_RecipesFile.FileName)
+                            If Not SaveRecipesFile(sfd_RecipesFile.FileName) Then e.Cancel = True : Exit Sub
                         Else
                             e.Cancel = True
                             Exit Sub
                         End If
                     Else
                         'save under filename in Settings
-                        SaveRecipesFile(o_Settings.ActualProjectFilename)
+                        If Not SaveRecipesFile(o_Settings.ActualProjectFilename) Then e.Cancel = True : Exit Sub
                     End If
                     SetFileChangedInfo(False)
             End Select
@@ -334,7 +334,7 @@ Partial Public Class frmMain
             sRecipeFile = o_Settings.ActualProjectFilename
         End If
 
-        SaveRecipesFile(sRecipeFile)
+        If Not SaveRecipesFile(sRecipeFile) Then Exit Sub
         'set form title to new filename
         sSplitedFilename = Split(sRecipeFile, "\")
         ' The title uses only the part after the last "\", so "C:\r\line1.rfl" shows "line1.rfl".
@@ -453,12 +453,13 @@ Partial Public Class frmMain
 
     Private Function SaveRecipesFile(ByVal sFilename As String) As Boolean
 
-        o_RecipeCollection.SaveRecipes(sFilename)
+        ' A failed save, which SaveRecipes reports, leaves the project marked as changed.
+        If Not o_RecipeCollection.SaveRecipes(sFilename) Then Return False
 
         ' Saving also makes this file the one reopened at startup.
         o_Settings.MostRecentProject = sFilename
         SetFileChangedInfo(False)
-
+        Return True
     End Function
 
     Private Function LoadRecipesFile(ByVal sFilename As String) As Boolean

@@ -224,6 +224,15 @@ Partial Public Class frmMain
                             txt_RecipeDataField.Text = CStr(dNewValue)
                         End If
                     Catch
+                        ' Text that is no number is refused. A field without limits takes any
+                        ' number unchecked.
+                        If Not IsNumeric(txt_RecipeDataField.Text) Then
+                            MessageBox.Show("The value you entered is out of bounds." & ControlChars.CrLf & "Please correct this.", "Out of bounds", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            txt_RecipeDataField.SelectionStart = 0
+                            txt_RecipeDataField.SelectionLength = txt_RecipeDataField.TextLength
+                            txt_RecipeDataField.Focus()
+                            Return
+                        End If
                     End Try
                 Case clsField.e_DatatypeAPP.eInt16, clsField.e_DatatypeAPP.eInt32, clsField.e_DatatypeAPP.eInt64
                     Try
@@ -234,10 +243,10 @@ Partial Public Class frmMain
                             txt_RecipeDataField.Focus()
                             Return
                         End If
-                        ' CInt parses the text as a number and rounds half to even before
+                        ' CLng parses the text as a number and rounds half to even before
                         ' comparing, so with limits 0 and 10 the text "10.4" becomes 10 and is
                         ' accepted.
-                        If CInt(txt_RecipeDataField.Text) < CInt(sMinVal) Or CInt(txt_RecipeDataField.Text) > CInt(sMaxVal) Then
+                        If CLng(txt_RecipeDataField.Text) < CLng(sMinVal) Or CLng(txt_RecipeDataField.Text) > CLng(sMaxVal) Then
                             MessageBox.Show("The value you entered is out of bounds." & ControlChars.CrLf & "Please correct this.", "Out of bounds", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             txt_RecipeDataField.SelectionStart = 0
                             txt_RecipeDataField.SelectionLength = txt_RecipeDataField.TextLength
@@ -251,6 +260,13 @@ Partial Public Class frmMain
                             txt_RecipeDataField.Text = CStr(iNewValue)
                         End If
                     Catch
+                        If Not IsNumeric(txt_RecipeDataField.Text) Then
+                            MessageBox.Show("The value you entered is out of bounds." & ControlChars.CrLf & "Please correct this.", "Out of bounds", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            txt_RecipeDataField.SelectionStart = 0
+                            txt_RecipeDataField.SelectionLength = txt_RecipeDataField.TextLength
+                            txt_RecipeDataField.Focus()
+                            Return
+                        End If
                     End Try
                 Case clsField.e_DatatypeAPP.eString
             End Select

@@ -189,7 +189,8 @@ Partial Public Class frmMain
                     ' trimmed to 12.
                     sNode = sNode.Remove(sNode.Length - 1, 1)
                     sSplit = Microsoft.VisualBasic.Strings.Split(sNode, "(")
-                    sNode = Trim(sSplit(1))
+                    ' Without the number in brackets it is the recipe's own.
+                    sNode = If(UBound(sSplit) > 0, Trim(sSplit(1)), CStr(o_RecipeCollection.GetRecipe(Split(oNode.Tag, "|")(0)).RecipeNumber))
                     i16NodeNum = CInt(sNode)
 
                     If i16NodeNum = iRecipeNumber Then
@@ -204,6 +205,8 @@ Partial Public Class frmMain
                         If bRet = True Then
                             tree_Recipes.Nodes(0).Nodes(oNode.Index).Remove()
                         End If
+                        ' Numbers are unique, and the loop must not go on over the changed nodes.
+                        Exit For
                     End If
                 Next
             End If
@@ -230,6 +233,7 @@ Partial Public Class frmMain
             Randomize()
             iSearchHandle = CInt(Int((999999999.0F * Rnd()) + 1.0F))
             sHandle = CStr(iSearchHandle)
+            oSearchresults = Nothing
 
             Try
                 'Try if an value excists
@@ -259,7 +263,8 @@ Partial Public Class frmMain
             sSecondSplit = Microsoft.VisualBasic.Strings.Split(sRecipeNum, "(")
 
             sRecipeNum = Trim(sSecondSplit(0))
-            Dim sRecipeNumber As String = Trim(sSecondSplit(1))
+            ' Without the number in brackets the text holds no "(".
+            Dim sRecipeNumber As String = If(UBound(sSecondSplit) > 0, Trim(sSecondSplit(1)), "")
 
             Try
                 tree_Recipes.SelectedNode = oNode
@@ -302,7 +307,8 @@ Partial Public Class frmMain
             sSecondSplit = Microsoft.VisualBasic.Strings.Split(sRecipeNum, "(")
 
             sRecipeNum = Trim(sSecondSplit(0))
-            Dim sRecipeNumber As String = Trim(sSecondSplit(1))
+            ' Without the number in brackets the text holds no "(".
+            Dim sRecipeNumber As String = If(UBound(sSecondSplit) > 0, Trim(sSecondSplit(1)), "")
 
             Try
                 tree_Recipes.SelectedNode = oNode
@@ -359,8 +365,14 @@ Partial Public Class frmMain
             s_RecipeName = oNode.Text.Remove(oNode.Text.Length - 1, 1)
             sSecondSplit = Microsoft.VisualBasic.Strings.Split(s_RecipeName, "(")
 
-            s_RecipeName = Trim(sSecondSplit(0))
-            s_RecipeNumber = Trim(sSecondSplit(1))
+            If UBound(sSecondSplit) > 0 Then
+                s_RecipeName = Trim(sSecondSplit(0))
+                s_RecipeNumber = Trim(sSecondSplit(1))
+            Else
+                ' Without the number in brackets the text is the whole name.
+                s_RecipeName = oNode.Text
+                s_RecipeNumber = CStr(o_RecipeCollection.GetRecipe(s_RecTag).RecipeNumber)
+            End If
 
             ' Raised while the recipe is still in the collection.
             EventHandler.RecipeDeleted(s_RecipeName, s_RecipeNumber, s_RecTag, CInt(s_RecNum))
@@ -546,16 +558,16 @@ Partial Public Class frmMain
                     GoTo NextCase
             End Select
 
-            ' Without a project file name the user picks one; cancelling that dialog saves
-            ' nothing and keeps the project open.
+            ' Without a project file name the user picks one; cancelling that dialog, or a failed
+            ' save, keeps the project open.
             If o_Settings.ActualProjectFilename = "" Then
                 If sfd_RecipesFile.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                    SaveRecipesFile(sfd_RecipesFile.FileName)
+                    If Not SaveRecipesFile(sfd_RecipesFile.FileName) Then Exit Sub
                 Else
                     Exit Sub
                 End If
             Else
-                SaveRecipesFile(o_Settings.ActualProjectFilename)
+                If Not SaveRecipesFile(o_Settings.ActualProjectFilename) Then Exit Sub
             End If
             SetFileChangedInfo(False)
         End If

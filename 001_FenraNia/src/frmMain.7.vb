@@ -244,8 +244,7 @@ Partial Public Class frmMain
 		If sfd_RecipesFile.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
 			o_Settings.ActualProjectFilename = sfd_RecipesFile.FileName
-			SaveRecipesFile(sfd_RecipesFile.FileName)
-			SetFileChangedInfo(False)
+			If SaveRecipesFile(sfd_RecipesFile.FileName) Then SetFileChangedInfo(False)
 
 		End If
 
@@ -415,8 +414,8 @@ Partial Public Class frmMain
 		Dim sDataMinValue As String
 		Dim sDataMaxValue As String
 
-		Dim iRecipeDataMinValue As Short
-		Dim iRecipeDataMaxValue As Short
+		Dim iRecipeDataMinValue As Long
+		Dim iRecipeDataMaxValue As Long
 
 		Dim aItemInfo() As String
 
@@ -452,8 +451,8 @@ Partial Public Class frmMain
 					sDataMinValue = aItemInfo(1)
 					sDataMaxValue = aItemInfo(2)
 
-					iRecipeDataMinValue = CInt(sDataMinValue)
-					iRecipeDataMaxValue = CInt(sDataMaxValue)
+					iRecipeDataMinValue = CLng(sDataMinValue)
+					iRecipeDataMaxValue = CLng(sDataMaxValue)
 
 				Catch
 					MessageBox.Show("Error, Min/Max-Value could not be retrieved.")
@@ -511,7 +510,7 @@ Partial Public Class frmMain
 							If e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9 _
 							Or e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then
 								Dim sOutputString As String = ""
-								Dim iDigits As Short = 0
+								Dim iDigits As Long = 0
 
 								Select Case e.KeyCode
 									' Keys.D0 to D9 lie below Keys.A and NumPad0 to 9 above
@@ -532,7 +531,7 @@ Partial Public Class frmMain
 								sOutputString = txt_RecipeDataField.Text
 								sOutputString = sOutputString.Remove(txt_RecipeDataField.SelectionStart, txt_RecipeDataField.SelectionLength)
 								sOutputString = sOutputString.Insert(txt_RecipeDataField.SelectionStart, CStr(iDigits))
-								iDigits = CShort(sOutputString)
+								iDigits = CLng(sOutputString)
 
 								If iDigits > iRecipeDataMaxValue Then
 									If e.KeyCode <> Keys.Back And e.KeyCode <> Keys.Delete _
@@ -550,9 +549,10 @@ Partial Public Class frmMain
 							End If
 
 							' Also blocks any further digit once the current value already reaches
-							' the maximum. Empty or non-numeric text makes CInt throw, and the
-							' empty Catch keeps the decision made above.
-							If CInt(txt_RecipeDataField.Text) >= iRecipeDataMaxValue Then
+							' the maximum, unless the key replaces a selection. Empty or non-numeric
+							' text makes CLng throw, and the empty Catch keeps the decision made
+							' above.
+							If txt_RecipeDataField.SelectionLength = 0 And CLng(txt_RecipeDataField.Text) >= iRecipeDataMaxValue Then
 
 								If e.KeyCode <> Keys.Back And e.KeyCode <> Keys.Delete _
 								And e.KeyCode <> Keys.End And e.KeyCode <> Keys.Home And e.KeyCode <> Keys.Clear Then

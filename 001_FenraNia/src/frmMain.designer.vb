@@ -107,7 +107,7 @@ Partial Public Class frmMain
         '
         'ofd_RecipesFile
         '
-        Me.ofd_RecipesFile.DefaultExt = "*.rfl"
+        Me.ofd_RecipesFile.DefaultExt = "rfl"
         Me.ofd_RecipesFile.Filter = resources.GetString("ofd_RecipesFile.Filter")
         Me.ofd_RecipesFile.Title = resources.GetString("ofd_RecipesFile.Title")
         '

@@ -276,7 +276,7 @@ Public Class frmNPAddFields
 
             ' Row layout is name, then subitems default, min, max, unit, unit factor, APP type,
             ' PLC type, address, transmit factor, picture, description. lvFields_Click reads
-            ' positions 1, 7, 8, 10 and 11 by number, so both places must change together.
+            ' the positions by number, so both places must change together.
             Dim item As New ListViewItem(txtFieldname.Text)
             ' The tag is "ID|culture". btnChangeField splits it on "|" and parses the first part
             ' with CLng, so the numeric ID must stay first.
@@ -367,13 +367,18 @@ Public Class frmNPAddFields
     Private Sub lvFields_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvFields.Click
 
         Me.Cursor = Cursors.WaitCursor
-        ' Needs a selected row; MultiSelect is off, so index 0 is the only one. Only name,
-        ' default, PLC type, address, picture and description are copied back. Min, max, units,
-        ' factors and APP type keep what the editor last held.
+        ' Needs a selected row; MultiSelect is off, so index 0 is the only one. Every column is
+        ' copied back into the editor.
         txtFieldname.Text = lvFields.SelectedItems.Item(0).Text
         txtFieldDefaultValue.Text = lvFields.SelectedItems.Item(0).SubItems(1).Text
+        txtFieldMinimumValue.Text = lvFields.SelectedItems.Item(0).SubItems(2).Text
+        txtFieldMaximumValue.Text = lvFields.SelectedItems.Item(0).SubItems(3).Text
+        txtFieldUnits.Text = lvFields.SelectedItems.Item(0).SubItems(4).Text
+        txtFieldUnitFactor.Text = lvFields.SelectedItems.Item(0).SubItems(5).Text
+        cmbFieldDatatypeApp.Text = lvFields.SelectedItems.Item(0).SubItems(6).Text
         cmbFieldDatatypePLC.Text = lvFields.SelectedItems.Item(0).SubItems(7).Text
         txtFieldAddress.Text = lvFields.SelectedItems.Item(0).SubItems(8).Text
+        txtFieldTransmitFactor.Text = lvFields.SelectedItems.Item(0).SubItems(9).Text
         picField.Tag = lvFields.SelectedItems.Item(0).SubItems(10).Text
         If Trim(lvFields.SelectedItems.Item(0).SubItems(10).Text) <> "" Then
             ' The image is only reloaded when the stored path exists. The Tag takes the path

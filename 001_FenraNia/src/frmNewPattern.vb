@@ -179,6 +179,7 @@ Public Class frmNewPattern
             ' Blocks until the add-fields dialog closes. This hidden form is its owner and closes
             ' only afterwards.
             frmForm.ShowDialog(Me)
+            frmForm.Dispose()
 
             ' Finally, we can close this (parent) form.
             Me.Close()
@@ -194,6 +195,8 @@ Public Class frmNewPattern
         ' Select the picture for the pattern, if any's desired.
 
         If Me.ofd_Pictures.ShowDialog() = DialogResult.OK Then
+            ' The picture chosen before is released, and with it its file.
+            If Not Me.picPattern.Image Is Nothing Then Me.picPattern.Image.Dispose()
             Me.picPattern.Image = System.Drawing.Image.FromFile(Me.ofd_Pictures.FileName)
             ' The path is kept in Tag because the loaded Image does not carry its file name. It is
             ' read back when the pattern is created.

@@ -61,6 +61,26 @@ Public Class DeleteMultipleTests
     End Sub
 
     <Fact>
+    Public Sub WithoutNumbersInBracketsRangesAndPatternsAreDeleted()
+        Using oCloser As New MessageCloser
+            Dim oMain As MainHarness = StartMain(oCloser)
+            CType(oMain.Field("_o_Settings"), clsSettings).ShowRecipeNumberInBrackets = False
+            oMain.CallPrivate("LoadRecipesFile", SampleProject())
+            oCloser.Answer = DialogResult.Yes
+            Assert.Equal("Mixer fast, Mixer", DeleteMultiple(oMain, Sub(d)
+                                                                        d.num_DeleteConsecutivelyTo.Value = 2
+                                                                        d.num_DeleteConsecutivelyFrom.Value = 2
+                                                                    End Sub))
+            Assert.Equal("Mixer fast", DeleteMultiple(oMain, Sub(d)
+                                                                 d.rdo_DeleteSearchPattern.Checked = True
+                                                                 d.txt_SearchPattern.Text = "Mixer"
+                                                             End Sub))
+            Assert.DoesNotContain(oCloser.Messages, Function(s) s.StartsWith("Error while trying to delete"))
+            oMain.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SearchPatternDeletesItsHitsButNeverTheLastRecipe()
         Using oCloser As New MessageCloser
             Dim oMain As MainHarness = StartMain(oCloser, SampleProject())

@@ -47,7 +47,7 @@ Public Class NewProjectTests
                 NewPattern(oMain, "Oven",
                     Sub(oFields)
                         AddField(oFields, "Heat", "300")
-                        AddField(oFields, "Time", "300")
+                        AddField(oFields, "Time", "60")
                         oFields.lvFields.Items(0).Selected = True
                         GetType(frmNPAddFields).GetMethod("lvFields_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oFields, New Object() {oFields.lvFields, EventArgs.Empty})
                         oFields.txtFieldDefaultValue.Text = "180"
@@ -65,7 +65,7 @@ Public Class NewProjectTests
                 Assert.Equal("Oven (1)", oMain.tree_Recipes.Nodes(0).Nodes(0).Text)
                 Assert.True(oMain.Enabled)
                 oMain.tree_Recipes.SelectedNode = oMain.tree_Recipes.Nodes(0).Nodes(0)
-                Assert.Equal("Heat|180|From '0' to '300', Time|30|From '0' to '300'", String.Join(", ", oMain.lv_RecipeData.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "|" & i.SubItems(1).Text & "|" & i.SubItems(2).Text)))
+                Assert.Equal("Heat|180|From '0' to '300', Time|30|From '0' to '60'", String.Join(", ", oMain.lv_RecipeData.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "|" & i.SubItems(1).Text & "|" & i.SubItems(2).Text)))
 
                 ' Cancelling the file name of the unnamed project keeps it and its changes.
                 oCloser.Answer = DialogResult.Yes

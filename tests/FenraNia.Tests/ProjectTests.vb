@@ -2,13 +2,18 @@ Public Class ProjectTests
 
     <Fact>
     Public Sub AProjectGivenAtStartIsLoaded()
-        Using oCloser As New MessageCloser
-            Dim oMain As MainHarness = StartMain(oCloser, SampleProject())
-            Assert.Equal("Mixer (1), Mill (2), Mixer fast (3)", oMain.RecipeNames())
-            Assert.EndsWith("sample.rfl", oMain.Text)
-            Assert.True(oMain.mnuMain_SaveProject.Enabled)
-            oMain.Dispose()
-        End Using
+        ' A project saved without a version loads as well.
+        Dim sNoVersion As String = SampleProject()
+        IO.File.WriteAllText(sNoVersion, IO.File.ReadAllText(sNoVersion).Replace("CreatedWithAppVersion=""1.0.0.0""", "CreatedWithAppVersion="""""))
+        For Each sProject As String In New String() {SampleProject(), sNoVersion}
+            Using oCloser As New MessageCloser
+                Dim oMain As MainHarness = StartMain(oCloser, sProject)
+                Assert.Equal("Mixer (1), Mill (2), Mixer fast (3)", oMain.RecipeNames())
+                Assert.EndsWith("sample.rfl", oMain.Text)
+                Assert.True(oMain.mnuMain_SaveProject.Enabled)
+                oMain.Dispose()
+            End Using
+        Next
     End Sub
 
     <Fact>
@@ -70,6 +75,14 @@ Public Class ProjectTests
 
             WithFileDialog(oMain.sfd_RecipesFile, sCopy, Sub() oMain.mnuMain_SaveAsProject.PerformClick())
             Assert.Contains("Description=""Milling oak""", IO.File.ReadAllText(sCopy))
+
+            ' A save that fails leaves the project marked as changed.
+            IO.File.Delete(sCopy)
+            IO.Directory.CreateDirectory(sCopy)
+            oMain.txtRecipeDescription.Text = "Milling ash"
+            oMain.mnuMain_SaveProject.PerformClick()
+            Assert.Contains(oCloser.Messages, Function(s) s.StartsWith("An exception has occured while trying to save the recipes file."))
+            Assert.EndsWith("*", oMain.Text)
 
             oMain.mnuMain_CloseProject.PerformClick()
             Assert.Equal(0, oMain.tree_Recipes.Nodes.Count)

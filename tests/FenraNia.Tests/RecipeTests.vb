@@ -46,6 +46,9 @@ Public Class RecipeTests
             Pump()
             Assert.Contains(oCloser.Messages, Function(s) s.StartsWith("The value you entered is out of bounds."))
             Assert.Equal("100", oMain.lv_RecipeData.Items(0).SubItems(1).Text)
+            oMain.txt_RecipeDataField.Text = "abc"
+            oMain.btnApplyData.PerformClick()
+            Assert.Equal("100", oMain.lv_RecipeData.Items(0).SubItems(1).Text)
 
             Dim Intercepts = Function(oKey As Keys, sText As String) As Boolean
                                  oMain.txt_RecipeDataField.Text = sText
@@ -58,6 +61,20 @@ Public Class RecipeTests
             Assert.True(Intercepts(Keys.D5, "50"))
             Assert.True(Intercepts(Keys.A, "4"))
             Assert.False(Intercepts(Keys.Back, "4"))
+            oMain.Dispose()
+        End Using
+
+        ' Limits beyond the Int16 range.
+        Dim sProject As String = SampleProject()
+        IO.File.WriteAllText(sProject, IO.File.ReadAllText(sProject).Replace("Max=""500"">100<", "Max=""100000"">100<"))
+        Using oCloser As New MessageCloser
+            Dim oMain As MainHarness = StartMain(oCloser, sProject)
+            SelectField(oMain, 0, 0)
+            oMain.txt_RecipeDataField.Text = "99999"
+            oMain.txt_RecipeDataField.SelectionStart = 5
+            oMain.CallPrivate("txt_RecipeDataField_KeyDown", oMain.txt_RecipeDataField, New KeyEventArgs(Keys.D9))
+            Assert.True(CBool(oMain.Field("bInterceptKey")))
+            Assert.DoesNotContain("Error, Min/Max-Value could not be retrieved.", oCloser.Messages)
             oMain.Dispose()
         End Using
     End Sub

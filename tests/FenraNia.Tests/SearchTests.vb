@@ -11,7 +11,8 @@ Public Class SearchTests
     <Fact>
     Public Sub FindFirstAndNextWalkThroughTheHitsThenSayNoneIsLeft()
         Using oCloser As New MessageCloser
-            Dim oMain As MainHarness = StartMain(oCloser, SampleProject())
+            Dim sProject As String = SampleProject()
+            Dim oMain As MainHarness = StartMain(oCloser, sProject)
             Dim oSearch As frmSearch = OpenSearch(oMain)
             oSearch.txt_SearchPattern.Text = "Mix*"
             oSearch.btn_FindFirst.PerformClick()
@@ -21,6 +22,14 @@ Public Class SearchTests
             oSearch.btn_FindNext.PerformClick()
             Pump()
             Assert.Contains("No more hits.", oCloser.Messages)
+
+            ' Without the numbers in brackets the names alone are shown and found.
+            CType(oMain.Field("_o_Settings"), clsSettings).ShowRecipeNumberInBrackets = False
+            oMain.CallPrivate("LoadRecipesFile", sProject)
+            oSearch.btn_FindFirst.PerformClick()
+            Assert.Equal("Mixer fast", oMain.SelectedText())
+            oSearch.btn_FindNext.PerformClick()
+            Assert.Equal("Mixer", oMain.SelectedText())
             oSearch.Close()
             oMain.Dispose()
         End Using
