@@ -37,6 +37,7 @@ Public Class clsExport
             Dim theEntry As ZipEntry = Nothing
             Dim sFilename As String = ""
             Dim sDirectory As String = ""
+            Dim streamWriter As FileStream = Nothing
 
             Try
                 Do
@@ -71,7 +72,7 @@ Public Class clsExport
                     pieces = Split(sDirectory, "\")
                     sDirectory = pieces(UBound(pieces))
 
-                    Dim streamWriter As FileStream = File.Create(sFilename & sDirectory)
+                    streamWriter = File.Create(sFilename & sDirectory)
 
                     Dim size As Integer = 2048
                     ' A VB array bound is the upper index, so this buffer holds 2049 bytes.
@@ -92,6 +93,7 @@ Public Class clsExport
                 MessageBox.Show(ex.Message, "Exception", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
             Finally
+                If Not streamWriter Is Nothing Then streamWriter.Close()
                 s.Close()
             End Try
             Return True
@@ -233,7 +235,8 @@ Public Class clsExport
 
         Catch ex As Exception
             ' An error ends this folder's remaining files and subfolders, but the caller still
-            ' finishes the archive.
+            ' finishes the archive. The file being read is released.
+            If Not strmFile Is Nothing Then strmFile.Close()
             MessageBox.Show(ex.Message, "Critical Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -413,6 +416,8 @@ Public Class clsExport
             Loop
 
         Catch ex As Exception
+            strmZipOutputStream.Close()
+            strmFileStream.Close()
             Throw ex
         End Try
         strmZipOutputStream.Finish()

@@ -624,6 +624,7 @@ Public Class clsRecipeCollection
         ' A duplicate ID, compared without case, makes Add throw to the caller; there is no Try
         ' here.
         glbRecipesCollection.Add(oRecipe, oRecipe.ID)
+        Return True
 
     End Function
 
@@ -730,7 +731,7 @@ Public Class clsRecipeCollection
         glbRecipesCollection.Add(oNewEditRecipe, oNewEditRecipe.ID)
 
         oNewRecipe = oNewEditRecipe
-
+        Return True
     End Function
 
     '//////////////////////////////////////////////////////////////

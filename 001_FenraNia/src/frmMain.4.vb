@@ -566,13 +566,13 @@ Partial Public Class frmMain
             'Sortierblock
             Dim oReverser = New myReverserClass()
 
-            Dim sTempArray(1) As String
+            Dim sTempArray(-1) As String
             Dim iIndex As Short = -1
 
             oFields = oRecipe.GetAllFields
             For Each oField In oFields
-                ' The array starts with two slots. The first pass shrinks it to one, and each
-                ' field adds one more, so three fields give bounds 0 to 2.
+                ' The array starts empty, so a recipe without fields shows an empty list, and each
+                ' field adds one slot, so three fields give bounds 0 to 2.
                 ReDim Preserve sTempArray(iIndex + 1)
                 iIndex += 1
                 oInfoClass = oField.GetInfoClass(sCultureInfo)

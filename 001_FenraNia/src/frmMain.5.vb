@@ -416,7 +416,7 @@ Partial Public Class frmMain
                         ' CancelEdit stops the tree from overwriting the Text set on the next line
                         ' with the typed label.
                         e.CancelEdit = True
-                        e.Node.Text = sRecipeName & " (" & o_Recipe.RecipeNumber & ")"
+                        e.Node.Text = sRecipeName & If(CBool(o_Settings.ShowRecipeNumberInBrackets), " (" & o_Recipe.RecipeNumber & ")", "")
                         Exit Sub
                     ElseIf e.Label = "" Then
                         'Kein leerr Feldname zulassen
@@ -433,7 +433,7 @@ Partial Public Class frmMain
                         Dim o_RecipeInfoClass As clsRecPatInfo = o_Recipe.GetInfoClass(o_Settings.CultureInfo)
                         sRecipeName = o_RecipeInfoClass.Name
                         e.CancelEdit = True
-                        e.Node.Text = sRecipeName & " (" & o_Recipe.RecipeNumber & ")"
+                        e.Node.Text = sRecipeName & If(CBool(o_Settings.ShowRecipeNumberInBrackets), " (" & o_Recipe.RecipeNumber & ")", "")
                         Exit Sub
                     Else
                         o_RecipeCollection.ChangeRecipeName(o_Recipe.ID, e.Label, o_Settings.CultureInfo)
@@ -458,7 +458,7 @@ Partial Public Class frmMain
                         Dim o_RecipeInfoClass As clsRecPatInfo = o_Recipe.GetInfoClass(o_Settings.CultureInfo)
                         sRecipeName = o_RecipeInfoClass.Name
                         e.CancelEdit = True
-                        e.Node.Text = sRecipeName & " (" & o_Recipe.RecipeNumber & ")"
+                        e.Node.Text = sRecipeName & If(CBool(o_Settings.ShowRecipeNumberInBrackets), " (" & o_Recipe.RecipeNumber & ")", "")
                         Exit Sub
                     ElseIf e.Label = "" Then
                         'Kein leerer Wert zulassen
@@ -471,7 +471,7 @@ Partial Public Class frmMain
                         Dim o_RecipeInfoClass As clsRecPatInfo = o_Recipe.GetInfoClass(o_Settings.CultureInfo)
                         sRecipeName = o_RecipeInfoClass.Name
                         e.CancelEdit = True
-                        e.Node.Text = sRecipeName & " (" & o_Recipe.RecipeNumber & ")"
+                        e.Node.Text = sRecipeName & If(CBool(o_Settings.ShowRecipeNumberInBrackets), " (" & o_Recipe.RecipeNumber & ")", "")
                         Exit Sub
                     Else
                         Try
@@ -479,29 +479,33 @@ Partial Public Class frmMain
                             ' A value outside the Short range, such as "40000", or a non-numeric
                             ' text throws and lands in the Catch below.
                             bNoWindowChange = o_RecipeCollection.ChangeRecipeNumber(o_Recipe.ID, CShort(CInt(e.Label)))
+                            ' Only a number that could be read can be one already in use.
+                            If bNoWindowChange = False Then
+                                MessageBox.Show(GetLangText(e_TextIdentifier.RECIPENUMBER_ALREADY_ASSIGNED, o_Settings.CultureInfo), _
+                                                GetLangText(e_TextIdentifier.RECIPENUMBER_ALREADY_ASSIGNED_HEADER, o_Settings.CultureInfo), _
+                                                MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Else
+                                SetFileChangedInfo(True)
+                            End If
                         Catch
                             MessageBox.Show(GetLangText(e_TextIdentifier.CHARACTER_ENTERED, o_Settings.CultureInfo), _
                                 GetLangText(e_TextIdentifier.CHARACTER_ENTERED_HEADER, o_Settings.CultureInfo), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         End Try
-                        If bNoWindowChange = False Then
-                            MessageBox.Show(GetLangText(e_TextIdentifier.RECIPENUMBER_ALREADY_ASSIGNED, o_Settings.CultureInfo), _
-                                            GetLangText(e_TextIdentifier.RECIPENUMBER_ALREADY_ASSIGNED_HEADER, o_Settings.CultureInfo), _
-                                            MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                        Else
-                            SetFileChangedInfo(True)
-                        End If
                     End If
                     If CBool(o_Settings.ShowRecipeNumberInBrackets) = True Then
                         Dim o_RecipeInfoClass As clsRecPatInfo = o_Recipe.GetInfoClass(o_Settings.CultureInfo)
                         sRecipeName = o_RecipeInfoClass.Name
                         e.CancelEdit = True
                         If bNoWindowChange Then
-                            ' This shows the text as typed, so "007" appears as "(007)" while the
-                            ' number stored is 7.
-                            e.Node.Text = sRecipeName & " (" & e.Label & ")"
+                            ' This shows the number as stored, so "007" appears as "(7)".
+                            e.Node.Text = sRecipeName & " (" & CShort(CInt(e.Label)) & ")"
                         Else
                             e.Node.Text = sRecipeName & " (" & o_Recipe.RecipeNumber & ")"
                         End If
+                    Else
+                        ' The label showed the number for editing; the name alone comes back.
+                        e.CancelEdit = True
+                        e.Node.Text = o_Recipe.GetInfoClass(o_Settings.CultureInfo).Name
                     End If
                 End If
             End If

@@ -139,8 +139,8 @@ Partial Public Class frmMain
                 ' A tag without "|" deletes nothing. The part before the first "|" names the
                 ' recipe in the collection.
                 If UBound(sSplit) > 0 Then
-                    Call o_RecipeCollection.DeleteRecipe(sSplit(0))
-                    tree_Recipes.SelectedNode.Remove()
+                    ' The node goes only with its recipe.
+                    If o_RecipeCollection.DeleteRecipe(sSplit(0)) Then tree_Recipes.SelectedNode.Remove()
                 End If
             End If
         Else

@@ -222,6 +222,8 @@ Public Class frmNPAddFields
     Private Sub btnFieldPictureSelect_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFieldPictureSelect.Click
         If ofd_Pictures.ShowDialog = DialogResult.OK Then
 
+            ' The picture shown before is released, and with it its file.
+            If Not picField.Image Is Nothing Then picField.Image.Dispose()
             picField.Image = System.Drawing.Bitmap.FromFile(ofd_Pictures.FileName)
             picField.Tag = ofd_Pictures.FileName
         End If
@@ -384,6 +386,7 @@ Public Class frmNPAddFields
             ' The image is only reloaded when the stored path exists. The Tag takes the path
             ' either way.
             If IO.File.Exists(lvFields.SelectedItems.Item(0).SubItems(10).Text) Then
+                If Not picField.Image Is Nothing Then picField.Image.Dispose()
                 picField.Image = System.Drawing.Bitmap.FromFile(lvFields.SelectedItems.Item(0).SubItems(10).Text)
             End If
         End If

@@ -218,7 +218,7 @@ Partial Public Class frmOptions
         Me.cmb_LanguageSelection.Items.Clear()
         Me.cmb_LanguageSelection.Items.Add("English")
         Me.cmb_LanguageSelection.Items.Add("Deutsch")
-        Me.cmb_LanguageSelection.SelectedText = "English"
+        Me.cmb_LanguageSelection.Text = "English"
 
         '-------------------------------------------------------------------------------------
         ' Get saved settings

@@ -72,12 +72,12 @@ Public Class frmSplash
     Private Sub tim_Splash_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tim_Splash.Tick
 
         ' The form closes on the tick after the count reaches iTimerFactor, so 16 ticks for a
-        ' factor of 15, and the bar value never exceeds iTimerFactor.
+        ' factor of 15. The ticks go on from the three load steps, so the bar ends full.
         If iActTimerState >= iTimerFactor Then
             Me.Close()
         Else
             iActTimerState = iActTimerState + 1
-            Me.ProgressBar1.Value = iActTimerState
+            Me.ProgressBar1.Value = iActTimerState + 3
 
         End If
 
