@@ -199,8 +199,9 @@ Partial Public Class frmMain
                     ' Kein Check, da byte nur von 0-255 geht und als hex oder dec ausgewertet werden kann
                 Case clsField.e_DatatypeAPP.eDouble
                     Try
-                        ' Blank input is refused here because CDbl would throw on an empty text.
-                        If Trim(txt_RecipeDataField.Text) = "" Then   'Triggert dauernd, wenn feld ""
+                        ' Blank or other text that is no number is refused here, before CDbl would
+                        ' throw on it. A field without limits then takes any number unchecked.
+                        If Not IsNumeric(txt_RecipeDataField.Text) Then   'Triggert dauernd, wenn feld ""
                             MessageBox.Show("The value you entered is out of bounds." & ControlChars.CrLf & "Please correct this.", "Out of bounds", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             txt_RecipeDataField.SelectionStart = 0
                             txt_RecipeDataField.SelectionLength = txt_RecipeDataField.TextLength
@@ -224,19 +225,10 @@ Partial Public Class frmMain
                             txt_RecipeDataField.Text = CStr(dNewValue)
                         End If
                     Catch
-                        ' Text that is no number is refused. A field without limits takes any
-                        ' number unchecked.
-                        If Not IsNumeric(txt_RecipeDataField.Text) Then
-                            MessageBox.Show("The value you entered is out of bounds." & ControlChars.CrLf & "Please correct this.", "Out of bounds", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                            txt_RecipeDataField.SelectionStart = 0
-                            txt_RecipeDataField.SelectionLength = txt_RecipeDataField.TextLength
-                            txt_RecipeDataField.Focus()
-                            Return
-                        End If
                     End Try
                 Case clsField.e_DatatypeAPP.eInt16, clsField.e_DatatypeAPP.eInt32, clsField.e_DatatypeAPP.eInt64
                     Try
-                        If Trim(txt_RecipeDataField.Text) = "" Then   'Triggert dauernd, wenn feld ""
+                        If Not IsNumeric(txt_RecipeDataField.Text) Then   'Triggert dauernd, wenn feld ""
                             MessageBox.Show("The value you entered is out of bounds." & ControlChars.CrLf & "Please correct this.", "Out of bounds", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             txt_RecipeDataField.SelectionStart = 0
                             txt_RecipeDataField.SelectionLength = txt_RecipeDataField.TextLength
@@ -260,13 +252,6 @@ Partial Public Class frmMain
                             txt_RecipeDataField.Text = CStr(iNewValue)
                         End If
                     Catch
-                        If Not IsNumeric(txt_RecipeDataField.Text) Then
-                            MessageBox.Show("The value you entered is out of bounds." & ControlChars.CrLf & "Please correct this.", "Out of bounds", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                            txt_RecipeDataField.SelectionStart = 0
-                            txt_RecipeDataField.SelectionLength = txt_RecipeDataField.TextLength
-                            txt_RecipeDataField.Focus()
-                            Return
-                        End If
                     End Try
                 Case clsField.e_DatatypeAPP.eString
             End Select

@@ -244,7 +244,7 @@ Partial Public Class frmMain
 		If sfd_RecipesFile.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
 			o_Settings.ActualProjectFilename = sfd_RecipesFile.FileName
-			If SaveRecipesFile(sfd_RecipesFile.FileName) Then SetFileChangedInfo(False)
+			SaveRecipesFile(sfd_RecipesFile.FileName)
 
 		End If
 
