@@ -1,3 +1,9 @@
+Option Strict Off
+Option Explicit On
+'------------------------------------------------------------------------
+#Region " Imports "
+
+Imports System.Data.Common
 Imports FenraNia.LogOn.Security
 Imports FenraNia.LogOn.Security.Permissions
 Imports FenraNia.configDataSetTableAdapters
@@ -9,6 +15,8 @@ Imports FenraNia.UserAdminToolbox
 Imports FenraNia.ProjectKeeper
 Imports System.Data.SqlClient
 Imports ICSharpCode.SharpZipLib.Zip
+#End Region
+
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
