@@ -311,15 +311,15 @@ Partial Public Class frmMain
 			o_Form.StartImport()
 
 			' After an import these toolbar buttons and menus, which need a loaded project, are
-			' enabled by their index.
-			ToolBar1.Buttons(2).Enabled = True
-			ToolBar1.Buttons(4).Enabled = True
-			ToolBar1.Buttons(6).Enabled = True
+			' enabled.
+			tbbtn_Save.Enabled = True
+			tbbtn_Search.Enabled = True
+			tbbtn_Print.Enabled = True
 
-			ToolBar_Recipes.Buttons(0).Enabled = True
-			ToolBar_Recipes.Buttons(1).Enabled = True
-			ToolBar_Recipes.Buttons(2).Enabled = True
-			ToolBar_Recipes.Buttons(3).Enabled = True
+			tbbtn_OneNewRecipe.Enabled = True
+			tbbtn_MultipleNewRecipes.Enabled = True
+			tbbtn_DeleteSelectedRecipe.Enabled = True
+			tbbtn_DeleteMultipleRecipes.Enabled = True
 
 			mnuMain_Search.Enabled = True
 

@@ -156,8 +156,7 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' The two button-state routines must list the same controls. The toolbar indices must follow
-    ''' the designer button order.
+    ''' The two button-state routines must list the same controls.
     ''' </summary>
     Private Function SetButtons_NoRecipeProjectLoaded()
 
@@ -169,14 +168,14 @@ Partial Public Class frmMain
         mnuMain_CloseProject.Enabled = False
         txtRecipeDescription.Enabled = False
 
-        ToolBar1.Buttons(2).Enabled = False
-        ToolBar1.Buttons(4).Enabled = False
-        ToolBar1.Buttons(6).Enabled = False
+        tbbtn_Save.Enabled = False
+        tbbtn_Search.Enabled = False
+        tbbtn_Print.Enabled = False
 
-        ToolBar_Recipes.Buttons(0).Enabled = False
-        ToolBar_Recipes.Buttons(1).Enabled = False
-        ToolBar_Recipes.Buttons(2).Enabled = False
-        ToolBar_Recipes.Buttons(3).Enabled = False
+        tbbtn_OneNewRecipe.Enabled = False
+        tbbtn_MultipleNewRecipes.Enabled = False
+        tbbtn_DeleteSelectedRecipe.Enabled = False
+        tbbtn_DeleteMultipleRecipes.Enabled = False
 
     End Function
 
@@ -190,14 +189,14 @@ Partial Public Class frmMain
         mnuMain_CloseProject.Enabled = True
         txtRecipeDescription.Enabled = True
 
-        ToolBar1.Buttons(2).Enabled = True
-        ToolBar1.Buttons(4).Enabled = True
-        ToolBar1.Buttons(6).Enabled = True
+        tbbtn_Save.Enabled = True
+        tbbtn_Search.Enabled = True
+        tbbtn_Print.Enabled = True
 
-        ToolBar_Recipes.Buttons(0).Enabled = True
-        ToolBar_Recipes.Buttons(1).Enabled = True
-        ToolBar_Recipes.Buttons(2).Enabled = True
-        ToolBar_Recipes.Buttons(3).Enabled = True
+        tbbtn_OneNewRecipe.Enabled = True
+        tbbtn_MultipleNewRecipes.Enabled = True
+        tbbtn_DeleteSelectedRecipe.Enabled = True
+        tbbtn_DeleteMultipleRecipes.Enabled = True
 
     End Function
 
