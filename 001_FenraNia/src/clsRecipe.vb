@@ -120,16 +120,16 @@ Public Class clsRecipe
     ''' </summary>
     Public Function GetInfoClass(ByVal sCultureInfo As String) As clsRecPatInfo
         Dim sKey As String
-        Dim glbFieldInfo As clsRecPatInfo = Nothing
+        Dim oStoredInfo As clsRecPatInfo = Nothing
         sKey = sRecipeID & "|" & sCultureInfo
         Dim oRecPatInfo As New clsRecPatInfo
         Try
-            glbFieldInfo = CType(glbRecPatInfoCollection.Item(sKey), clsRecPatInfo)
-            oRecPatInfo.CultureInfo = glbFieldInfo.CultureInfo
-            oRecPatInfo.Description = glbFieldInfo.Description
-            oRecPatInfo.Name = glbFieldInfo.Name
-            oRecPatInfo.OriginTagID = glbFieldInfo.OriginTagID
-            oRecPatInfo.PictureFile = glbFieldInfo.PictureFile
+            oStoredInfo = CType(glbRecPatInfoCollection.Item(sKey), clsRecPatInfo)
+            oRecPatInfo.CultureInfo = oStoredInfo.CultureInfo
+            oRecPatInfo.Description = oStoredInfo.Description
+            oRecPatInfo.Name = oStoredInfo.Name
+            oRecPatInfo.OriginTagID = oStoredInfo.OriginTagID
+            oRecPatInfo.PictureFile = oStoredInfo.PictureFile
             Return oRecPatInfo
 
         Catch
@@ -143,22 +143,22 @@ Public Class clsRecipe
     ''' ID.
     ''' </summary>
     Public Function GetFieldClass(ByVal sFieldID As String) As clsField
-        Dim p_glbFieldClass As clsField = Nothing
+        Dim oStoredField As clsField = Nothing
         Dim oFieldClass As New clsField
         Dim oRecPatInfo As clsRecPatInfo = Nothing
         Dim oRecPatInfoCollection As Collection = Nothing
         Dim oTmpCollection As Object = New Collection
         Try
-            p_glbFieldClass = CType(glbFieldCollection.Item(sFieldID), clsField)
-            oFieldClass.Address = p_glbFieldClass.Address
-            oFieldClass.Data = p_glbFieldClass.Data
-            oFieldClass.MinValue = p_glbFieldClass.MinValue
-            oFieldClass.MaxValue = p_glbFieldClass.MaxValue
-            oFieldClass.TransmitFactor = p_glbFieldClass.TransmitFactor
-            oFieldClass.DatatypeAPP = p_glbFieldClass.DatatypeAPP
-            oFieldClass.DatatypePLC = p_glbFieldClass.DatatypePLC
-            oFieldClass.ID = p_glbFieldClass.ID
-            oRecPatInfoCollection = p_glbFieldClass.GetAllInfos
+            oStoredField = CType(glbFieldCollection.Item(sFieldID), clsField)
+            oFieldClass.Address = oStoredField.Address
+            oFieldClass.Data = oStoredField.Data
+            oFieldClass.MinValue = oStoredField.MinValue
+            oFieldClass.MaxValue = oStoredField.MaxValue
+            oFieldClass.TransmitFactor = oStoredField.TransmitFactor
+            oFieldClass.DatatypeAPP = oStoredField.DatatypeAPP
+            oFieldClass.DatatypePLC = oStoredField.DatatypePLC
+            oFieldClass.ID = oStoredField.ID
+            oRecPatInfoCollection = oStoredField.GetAllInfos
             For Each oRecPatInfo In oRecPatInfoCollection
                 Dim oTmp As New clsRecPatInfo
                 oTmp.CultureInfo = oRecPatInfo.CultureInfo
@@ -233,9 +233,7 @@ Public Class clsGlobalMethods
 #Region "Properties"
     Public ReadOnly Property AssemblyVersion() As System.Version
         Get
-            Dim sString As String = ""
-            Dim oGlobalMethods As clsGlobalMethods = New clsGlobalMethods
-            Dim oType As Type = oGlobalMethods.GetType
+            Dim oType As Type = Me.GetType
             ' Reports the version of the assembly that contains this class, read again on every
             ' access.
             Dim oAssembly As System.Reflection.Assembly = Reflection.Assembly.GetAssembly(oType)

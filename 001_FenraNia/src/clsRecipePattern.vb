@@ -78,7 +78,7 @@ Public Class clsRecipePattern
         Try
 
             ' A missing key throws inside the Collection and is reported as False.
-            glbFieldCollection.Remove((sKey))
+            glbFieldCollection.Remove(sKey)
             Return True
         Catch ex As Exception
             Return False
@@ -121,7 +121,7 @@ Public Class clsRecipePattern
     ''' origin tag and culture.
     ''' </summary>
     Public Function GetFieldClass(ByVal sFieldID As String) As clsField
-        Dim glbTempClass As clsField = Nothing
+        Dim oStoredField As clsField = Nothing
         Dim oInfo As clsRecPatInfo = Nothing
         Dim colInfo As Collection = Nothing
 
@@ -131,13 +131,13 @@ Public Class clsRecipePattern
         ' Strict.
         Dim oRetCollInfo As Object = New Collection
         Try
-            glbTempClass = CType(glbFieldCollection.Item(sFieldID), clsField)
-            oReturn.Address = glbTempClass.Address
-            oReturn.Data = glbTempClass.Data
-            oReturn.DatatypeAPP = glbTempClass.DatatypeAPP
-            oReturn.DatatypePLC = glbTempClass.DatatypePLC
-            oReturn.ID = glbTempClass.ID
-            colInfo = glbTempClass.GetAllInfos
+            oStoredField = CType(glbFieldCollection.Item(sFieldID), clsField)
+            oReturn.Address = oStoredField.Address
+            oReturn.Data = oStoredField.Data
+            oReturn.DatatypeAPP = oStoredField.DatatypeAPP
+            oReturn.DatatypePLC = oStoredField.DatatypePLC
+            oReturn.ID = oStoredField.ID
+            colInfo = oStoredField.GetAllInfos
             'build new RecPatInfo class
             For Each oInfo In colInfo
                 Dim oRecPatInfo As New clsRecPatInfo
@@ -162,16 +162,16 @@ Public Class clsRecipePattern
     End Function
 
     Public Function SetFieldClass(ByVal oFieldClass As clsField) As Boolean
-        Dim glbTempClass As clsField = Nothing
+        Dim oStoredField As clsField = Nothing
         Try
-            glbTempClass = CType(glbFieldCollection.Item(oFieldClass.ID), clsField)
+            oStoredField = CType(glbFieldCollection.Item(oFieldClass.ID), clsField)
         Catch
         End Try
 
 
         ' Collection entries cannot be replaced in place, so the old one is removed first, and the
         ' replacement moves to the end of the order.
-        If glbTempClass Is Nothing = False Then
+        If oStoredField Is Nothing = False Then
             glbFieldCollection.Remove(oFieldClass.ID)
         End If
 
@@ -195,18 +195,18 @@ Public Class clsRecipePattern
     End Function
 
     Public Function GetInfoClass(ByVal sCultureInfo As String) As clsRecPatInfo
-        Dim glbTempClass As clsRecPatInfo = Nothing
+        Dim oStoredInfo As clsRecPatInfo = Nothing
         Dim sKey As String
         sKey = sPatternID & "|" & sCultureInfo
 
         Dim oReturn As New clsRecPatInfo
         Try
-            glbTempClass = CType(glbRecPatInfoCollection.Item(sKey), clsRecPatInfo)
-            oReturn.CultureInfo = glbTempClass.CultureInfo
-            oReturn.Description = glbTempClass.Description
-            oReturn.Name = glbTempClass.Name
-            oReturn.OriginTagID = glbTempClass.OriginTagID
-            oReturn.PictureFile = glbTempClass.PictureFile
+            oStoredInfo = CType(glbRecPatInfoCollection.Item(sKey), clsRecPatInfo)
+            oReturn.CultureInfo = oStoredInfo.CultureInfo
+            oReturn.Description = oStoredInfo.Description
+            oReturn.Name = oStoredInfo.Name
+            oReturn.OriginTagID = oStoredInfo.OriginTagID
+            oReturn.PictureFile = oStoredInfo.PictureFile
             Return oReturn
         Catch
             Return Nothing
@@ -216,19 +216,19 @@ Public Class clsRecipePattern
 
     Public Function GetAllInfos() As Collection
         Dim ReturnCollection As New Collection
-        Dim glbTempClass As clsRecPatInfo = Nothing
+        Dim oStoredInfo As clsRecPatInfo = Nothing
         Dim oObject As Object
         Dim oReturn As clsRecPatInfo
         ' The copies are keyed by origin tag and culture, not by the internal pattern key.
         For Each oObject In glbRecPatInfoCollection
             If TypeOf oObject Is clsRecPatInfo Then
-                glbTempClass = CType(oObject, clsRecPatInfo)
+                oStoredInfo = CType(oObject, clsRecPatInfo)
                 oReturn = New clsRecPatInfo
-                oReturn.CultureInfo = glbTempClass.CultureInfo
-                oReturn.Description = glbTempClass.Description
-                oReturn.Name = glbTempClass.Name
-                oReturn.OriginTagID = glbTempClass.OriginTagID
-                oReturn.PictureFile = glbTempClass.PictureFile
+                oReturn.CultureInfo = oStoredInfo.CultureInfo
+                oReturn.Description = oStoredInfo.Description
+                oReturn.Name = oStoredInfo.Name
+                oReturn.OriginTagID = oStoredInfo.OriginTagID
+                oReturn.PictureFile = oStoredInfo.PictureFile
                 ReturnCollection.Add(oReturn, oReturn.OriginTagID & "|" & oReturn.CultureInfo)
             End If
         Next
@@ -253,7 +253,7 @@ Public Class clsRecipePattern
         Try
 
             ' An unknown culture returns False.
-            glbRecPatInfoCollection.Remove((sKey))
+            glbRecPatInfoCollection.Remove(sKey)
             Return True
         Catch ex As Exception
             Return False

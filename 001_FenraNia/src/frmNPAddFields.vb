@@ -86,19 +86,19 @@ Public Class frmNPAddFields
         Dim newInf As clsRecPatInfo = Nothing
         Dim newFld As clsField = Nothing
 
-        Dim glbVersionNumber As Version = Nothing
-        Dim glbAPPVersionString As String = ""
+        Dim oVersion As Version = Nothing
+        Dim sAppVersionString As String = ""
 
         Dim strFileName As String = oNewPattern.SourceFilename
 
 
         If (Not oGlobalMethods Is Nothing) Then
 
-            glbVersionNumber = oGlobalMethods.AssemblyVersion
-            glbAPPVersionString = glbVersionNumber.Major & "." _
-                & glbVersionNumber.Minor & "." _
-                & glbVersionNumber.Build & "." _
-                & glbVersionNumber.Revision
+            oVersion = oGlobalMethods.AssemblyVersion
+            sAppVersionString = oVersion.Major & "." _
+                & oVersion.Minor & "." _
+                & oVersion.Build & "." _
+                & oVersion.Revision
         End If
 
 
@@ -113,12 +113,12 @@ Public Class frmNPAddFields
                 .Indentation = 3
                 .WriteStartDocument()
                 .WriteComment("Recipe Pattern - " & strFileName)
-                .WriteComment("created by Recipe Manager " & glbAPPVersionString & ", Copyright 2005 by Example Controls, Germany")
+                .WriteComment("created by Recipe Manager " & sAppVersionString & ", Copyright 2005 by Example Controls, Germany")
 
                 .WriteStartElement("RecipePattern") 'Create Root Node
 
                 .WriteStartElement("GlobalInfo")
-                .WriteAttributeString("CreatedWithAppVersion", glbAPPVersionString)
+                .WriteAttributeString("CreatedWithAppVersion", sAppVersionString)
                 .WriteEndElement()
 
                 .WriteStartElement("Pattern")
