@@ -255,7 +255,6 @@ Public Class clsExport
         Dim lFoldernumber As Long = 0
         Dim sFolderAppendix As String = ""
         Dim sTempPath As String = ""
-        Dim sZIPFile As String
         Dim oField As clsField
         Dim oInfo As clsRecPatInfo
         Dim oObj As Object = Nothing

@@ -223,7 +223,7 @@ Public Class clsRecipeCollection
         Dim oCurRecipe As clsRecipe = Nothing
         Dim sTempCopyBPFromRecipeID As String = ""
         Dim oAppVersion As System.Version = Nothing
-        Dim sAppVersionString As Object = ""
+        Dim sAppVersionString As String = ""
         ' Without SetGlobalMethodsClass, the version string stays empty and an empty
         ' CreatedWithAppVersion is written.
         If oGlobalMethods IsNot Nothing Then
@@ -246,7 +246,7 @@ Public Class clsRecipeCollection
 
                 'write the global info
                 .WriteStartElement("GlobalInfo")
-                .WriteAttributeString("CreatedWithAppVersion", CStr(sAppVersionString))
+                .WriteAttributeString("CreatedWithAppVersion", sAppVersionString)
                 .WriteEndElement()
 
                 'write the recipe pattern base information

@@ -440,25 +440,25 @@ Public Class clsSettings
 
             sExecutableName = Application.ExecutablePath
             s = Split(sExecutableName, "\")
-            sExecutableName = CStr(s(UBound(s)))
+            sExecutableName = s(UBound(s))
             sAppEXE = GetSetting("RenreLor Recipe Manager", "GlobalSettings", "AppEXE", sExecutableName)
             sRestartDir = GetSetting("RenreLor Recipe Manager", "GlobalSettings", "RestartDir", Application.StartupPath)
             sRestartEXE = GetSetting("RenreLor Recipe Manager", "GlobalSettings", "RestartEXE", IO.Path.Combine(Application.StartupPath, "MelvaRio.exe"))
 
 
-            iSplitter_Main_Vertical = CInt(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "SplitMV", CStr(165)))
-            iSplitter_Right_Horizontal = CInt(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "SplitRH", CStr(185)))
+            iSplitter_Main_Vertical = CInt(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "SplitMV", "165"))
+            iSplitter_Right_Horizontal = CInt(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "SplitRH", "185"))
 
-            iLVColumnSize_0 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_0", CStr(150)))
-            iLVColumnSize_1 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_1", CStr(150)))
-            iLVColumnSize_2 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_2", CStr(150)))
-            iLVColumnSize_3 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_3", CStr(0)))
-            iLVColumnSize_4 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_4", CStr(0)))
-            iLVColumnSize_5 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_5", CStr(0)))
-            iLVColumnSize_6 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_6", CStr(0)))
-            iLVColumnSize_7 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_7", CStr(0)))
-            iLVColumnSize_8 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_8", CStr(0)))
-            iLVColumnSize_9 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_9", CStr(0)))
+            iLVColumnSize_0 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_0", "150"))
+            iLVColumnSize_1 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_1", "150"))
+            iLVColumnSize_2 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_2", "150"))
+            iLVColumnSize_3 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_3", "0"))
+            iLVColumnSize_4 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_4", "0"))
+            iLVColumnSize_5 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_5", "0"))
+            iLVColumnSize_6 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_6", "0"))
+            iLVColumnSize_7 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_7", "0"))
+            iLVColumnSize_8 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_8", "0"))
+            iLVColumnSize_9 = CShort(GetSetting("RenreLor Recipe Manager", "GlobalSettings", "LVColumnSize_9", "0"))
 
 
             'synchronize global modvars and class variables
@@ -504,12 +504,12 @@ Public Class clsSettings
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "RecipePatternDirectory", sRecipePatternDirectory)
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "ExpertMode", CStr(bExpertMode))
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "TreeViewRecipeMode", CStr(iTreeViewRecipes))
-            SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "ExpertModeAuthorization", CStr(sExpertModeAuthorization))
+            SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "ExpertModeAuthorization", sExpertModeAuthorization)
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "MostRecentProject", sMostRecentProject)
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "ShowRecipeNumberInBrackets", CStr(bShowRecipeNumberInBrackets))
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "OpenMostRecentProjectAtStartup", CStr(bOpenMostRecentProjectAtStartup))
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "InstallDir", sInstallDir)
-            SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "AppEXE", CStr(sAppEXE))
+            SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "AppEXE", sAppEXE)
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "RestartDir", sRestartDir)
             SaveSetting("RenreLor Recipe Manager", "GlobalSettings", "RestartEXE", sRestartEXE)
 

@@ -301,7 +301,7 @@ Public Class frmDeleteMultipleRecipes
                                 prgBarRecipeDelete.Minimum = 0
                                 ' The number of matching recipes serves both as the bar's Maximum
                                 ' and as the value the following check tests.
-                                prgBarRecipeDelete.Maximum = oMainInstance.GetRecipesWithSearchPatternCount(CStr(txt_SearchPattern.Text), frmMain.e_SearchMethod.RegularExpression, chkSearchPattern_CaseSensitive.Checked)
+                                prgBarRecipeDelete.Maximum = oMainInstance.GetRecipesWithSearchPatternCount(txt_SearchPattern.Text, frmMain.e_SearchMethod.RegularExpression, chkSearchPattern_CaseSensitive.Checked)
                                 ' Check if all recipes would be deleted
                                 If prgBarRecipeDelete.Maximum >= iRecipeCount Then
                                     ' Not all recipes should be deleted --> abort and tell user
@@ -326,7 +326,7 @@ Public Class frmDeleteMultipleRecipes
                                 ' The wildcard branch counts matches the same way the
                                 ' regular-expression branch does, but it has no syntax check
                                 ' beforehand.
-                                prgBarRecipeDelete.Maximum = oMainInstance.GetRecipesWithSearchPatternCount(CStr(txt_SearchPattern.Text), frmMain.e_SearchMethod.WildcardPattern, chkSearchPattern_CaseSensitive.Checked)
+                                prgBarRecipeDelete.Maximum = oMainInstance.GetRecipesWithSearchPatternCount(txt_SearchPattern.Text, frmMain.e_SearchMethod.WildcardPattern, chkSearchPattern_CaseSensitive.Checked)
                                 ' Check if all recipes would be deleted
                                 If prgBarRecipeDelete.Maximum >= iRecipeCount Then
                                     ' Not all recipes should be deleted --> abort and tell user

@@ -171,7 +171,6 @@ Partial Public Class frmMain
 
         If lv_RecipeData.SelectedItems.Count > 0 Then
             'Find the fieldID
-            Dim sSelectedValue As String
             sMinVal = ""
             sMaxVal = ""
             ' A list item Tag has the form "FieldID|Min|Max". If Min or Max is missing, only a
@@ -463,7 +462,7 @@ Partial Public Class frmMain
                             ' CInt runs before CShort, so "12.5" becomes 12 and "12.6" becomes 13.
                             ' A value outside the Short range, such as "40000", or a non-numeric
                             ' text throws and lands in the Catch below.
-                            bNoWindowChange = o_RecipeCollection.ChangeRecipeNumber(o_Recipe.ID, CShort(CInt(e.Label)))
+                            bNoWindowChange = o_RecipeCollection.ChangeRecipeNumber(o_Recipe.ID, CShort(e.Label))
                             ' Only a number that could be read can be one already in use.
                             If bNoWindowChange = False Then
                                 MessageBox.Show(GetLangText(e_TextIdentifier.RECIPENUMBER_ALREADY_ASSIGNED, o_Settings.CultureInfo), _
@@ -483,7 +482,7 @@ Partial Public Class frmMain
                         e.CancelEdit = True
                         If bNoWindowChange Then
                             ' This shows the number as stored, so "007" appears as "(7)".
-                            e.Node.Text = sRecipeName & " (" & CShort(CInt(e.Label)) & ")"
+                            e.Node.Text = sRecipeName & " (" & CShort(e.Label) & ")"
                         Else
                             e.Node.Text = sRecipeName & " (" & o_Recipe.RecipeNumber & ")"
                         End If
