@@ -15,7 +15,6 @@ Module Module1
         Dim argument_switches() As String
         Dim argument_values() As String
         Dim hwnd As String = ""
-        Dim window As Long = 0
         Dim i As Short
         Dim sInsDirectory As String = ""
         Dim sEXE As String = ""
