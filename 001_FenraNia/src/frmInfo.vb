@@ -25,8 +25,8 @@ Public Class frmInfo
         If Not (oGlobalMethods Is Nothing) Then
 
             Dim sAssemblyInfo As String = ""
-            Dim AN As System.Version = oGlobalMethods.AssemblyVersion
-            sAssemblyInfo = AN.Major & "." & AN.Minor & "." & AN.Build & "." & AN.Revision
+            Dim oVersion As System.Version = oGlobalMethods.AssemblyVersion
+            sAssemblyInfo = oVersion.Major & "." & oVersion.Minor & "." & oVersion.Build & "." & oVersion.Revision
             lbl_RecipeManager_Title.Text = "Recipe Manager - V: " & sAssemblyInfo
 
         End If
