@@ -23,7 +23,7 @@ Partial Public Class frmMain
 		Online
 	End Enum
 
-	Public Class myReverserClass
+	Public Class myCaseInsensitiveComparer
 		Implements IComparer
 
 		''' <summary>

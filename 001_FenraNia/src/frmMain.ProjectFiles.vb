@@ -563,7 +563,7 @@ Partial Public Class frmMain
             txtRecipeDescription.Text = oInfoClass.Description
 
             'Sortierblock
-            Dim oReverser = New myReverserClass()
+            Dim oComparer As New myCaseInsensitiveComparer
 
             Dim sTempArray(-1) As String
             Dim iIndex As Short = -1
@@ -583,7 +583,7 @@ Partial Public Class frmMain
                         "|" & oInfoClass.Unit & "|" & oInfoClass.UnitFactor
             Next
             ' The comparer receives each whole joined line. The address is its first segment.
-            Array.Sort(sTempArray, oReverser)
+            Array.Sort(sTempArray, oComparer)
 
             For iIndex = 0 To UBound(sTempArray)
                 Dim sSplitData() As String

@@ -7,7 +7,7 @@ Partial Public Class frmMain
         Dim i As Int16
         Dim sCompareValue As String
         Dim oPrevSelected As System.Windows.Forms.TreeNode
-        Dim oReverser As Object = New myReverserClass
+        Dim oComparer As New myCaseInsensitiveComparer
         Dim sPrevSelectedTag As String
         Dim oNewTreeNode As TreeNode
         Dim sSplit As String()
@@ -54,7 +54,7 @@ Partial Public Class frmMain
             Next
 
             'Sort the SortArray
-            Array.Sort(sSortArray, oReverser)
+            Array.Sort(sSortArray, oComparer)
             'End sorting
 
             'Delete all TreeNodes below the first root node
@@ -70,7 +70,7 @@ Partial Public Class frmMain
                     oNewTreeNode = New System.Windows.Forms.TreeNode
 
                     oNewTreeNode.Text = sSplit(0)
-                    oNewTreeNode.Tag = CStr(sSplit(1))
+                    oNewTreeNode.Tag = sSplit(1)
 
                     iImageIndex = CInt(sSplit(2))
                     If iImageIndex >= 0 Then oNewTreeNode.ImageIndex = iImageIndex
@@ -85,7 +85,7 @@ Partial Public Class frmMain
                     iImageIndex = CInt(sSplit(0))
                     ' CInt drops the padding again, so "0000000007" and "Mix" give back "Mix (7)".
                     oNewTreeNode.Text = sSplit(1) & " (" & CStr(iImageIndex) & ")"
-                    oNewTreeNode.Tag = CStr(sSplit(2))
+                    oNewTreeNode.Tag = sSplit(2)
 
                     iImageIndex = CInt(sSplit(3))
                     If iImageIndex >= 0 Then
