@@ -223,7 +223,7 @@ Partial Public Class frmMain
         Dim sHandle As String = ""
         Dim oSearchresults As Collection = Nothing
         Dim sItem As String
-        Dim sSplit() As String, sSecondSplit() As String
+        Dim sSplit() As String
 
         coSearchResult = SearchRecipesWithSearchPattern(sSearchPattern, eSearchMode, bCaseSensitive)
 
@@ -253,18 +253,9 @@ Partial Public Class frmMain
             sSplit = Split(sItem, "|")
 
             Dim sRecNum As String = sSplit(0)
-            Dim sRecipeName As String = sSplit(1)
-            Dim sSelector As String = sSplit(2)
 
             ' The stored index is only valid while the tree is unchanged since the search.
             Dim oNode As TreeNode = tree_Recipes.Nodes(0).Nodes(CInt(sRecNum))
-
-            Dim sRecipeNum As String = oNode.Text.Remove(oNode.Text.Length - 1, 1)
-            sSecondSplit = Microsoft.VisualBasic.Strings.Split(sRecipeNum, "(")
-
-            sRecipeNum = Trim(sSecondSplit(0))
-            ' Without the number in brackets the text holds no "(".
-            Dim sRecipeNumber As String = If(UBound(sSecondSplit) > 0, Trim(sSecondSplit(1)), "")
 
             Try
                 tree_Recipes.SelectedNode = oNode
@@ -288,7 +279,7 @@ Partial Public Class frmMain
     Public Function SelectNextRecipe(ByVal iSearchHandle As Long) As Boolean
         Dim coSearchResult As Collection
         Dim sItem As String
-        Dim sSplit() As String, sSecondSplit() As String
+        Dim sSplit() As String
 
         ' The handle must still be stored. After the last hit it has been removed and this lookup
         ' fails.
@@ -298,17 +289,8 @@ Partial Public Class frmMain
             sSplit = Split(sItem, "|")
 
             Dim sRecNum As String = sSplit(0)
-            Dim sRecipeName As String = sSplit(1)
-            Dim sSelector As String = sSplit(2)
 
             Dim oNode As TreeNode = tree_Recipes.Nodes(0).Nodes(CInt(sRecNum))
-
-            Dim sRecipeNum As String = oNode.Text.Remove(oNode.Text.Length - 1, 1)
-            sSecondSplit = Microsoft.VisualBasic.Strings.Split(sRecipeNum, "(")
-
-            sRecipeNum = Trim(sSecondSplit(0))
-            ' Without the number in brackets the text holds no "(".
-            Dim sRecipeNumber As String = If(UBound(sSecondSplit) > 0, Trim(sSecondSplit(1)), "")
 
             Try
                 tree_Recipes.SelectedNode = oNode
